@@ -379,7 +379,7 @@ Partial Public Class Form1
         Next
     End Sub
 
-    Private Sub ButtonSpecAny1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonSpecAny1.Click
+    Private Sub ButtonSpecAny1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonSpecAny1.Click, KryptonButton2.Click
         panStavProgramu.Visible = Nothing
     End Sub
 
@@ -388,6 +388,110 @@ Partial Public Class Form1
         ' Selecting tab 6 raises SelectedPageChanged, which starts the activation and version
         ' check.
         XtraTabControl1.SelectedTabPageIndex = 6
+    End Sub
+
+    Private Sub Form1_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
+        ZobrazitDetailníPřehled()
+        ' Čísla kontrol složek a souborů se určí jednou za spuštění, jako u disků v GetAllDriveSize.
+        savekontrola = ZapsatKontrolu(iniFolder)
+        savekontrolaFile = ZapsatKontrolu(iniFile)
+    End Sub
+
+    ''' <summary>
+    ''' Zapíše čas kontroly do prvního volného klíče Scann_N sekce Scan a vrátí N.
+    ''' </summary>
+    Private Function ZapsatKontrolu(ByVal soubor As IniReader) As Integer
+        Dim citac As Integer
+        For citac = 0 To 999
+            If soubor.ReadString("Scan", "Scann_" & citac, "not") = "not" Then
+                soubor.Write("Scan", "Scann_" & citac, Now)
+                Exit For
+            End If
+        Next
+        Return citac
+    End Function
+
+    Private Sub chbOnTop_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chbOnTop.CheckedChanged
+        Me.TopMost = chbOnTop.Checked
+        ini.Write("General", "OnTop", chbOnTop.Checked)
+    End Sub
+
+    Private Sub chbOnTask_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chbOnTask.CheckedChanged
+        Me.ShowInTaskbar = chbOnTask.Checked
+        ini.Write("General", "OnTask", chbOnTask.Checked)
+    End Sub
+
+    Private Sub chbGrEff_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chbGrEff.CheckedChanged
+        setGraphicsEffects = chbGrEff.Checked
+        ini.Write("General", "GrEff", chbGrEff.Checked)
+    End Sub
+
+    ''' <summary>
+    ''' Zobrazí stav programu, aby uživatel viděl, proč je funkce zamčená, a mohl ji vyřešit.
+    ''' </summary>
+    Public Sub NeaktivovánoZobrazitStav()
+        btnVyřešit.Enabled = True
+        panStavProgramu.Visible = True
+    End Sub
+
+    Private Sub timNeaktivováno_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles timNeaktivováno.Tick
+        If aktivováno = 0 Then
+            NeaktivovánoZobrazitStav()
+        End If
+    End Sub
+
+    Private Sub btnAktualizovat_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAktualizovat.Click
+        Process.Start("http://vyrobce.example/aktual/")
+    End Sub
+
+    Private Sub KryptonButton6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KryptonButton6.Click
+        Process.Start(actPointPage)
+    End Sub
+
+    Private Sub KryptonButton1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KryptonButton1.Click
+        Process.Start("http://vyrobce.example/")
+    End Sub
+
+    Private Sub ButtonSpecAny4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonSpecAny4.Click
+        Process.Start("http://vyrobce.example/onlinehelp/gds60.html")
+    End Sub
+
+    Private Sub btnUložitKlíč_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnUložitKlíč.Click
+        ini.Write("Activate", "Mail", tbActOverMail.Text)
+        ini.Write("Activate", "Key", tbActOverKlic.Text)
+        ' Kontrola aktivace a aktualizace proběhne znovu, jako při otevření záložky.
+        XtraTabControl1_SelectedPageChanged(Nothing, Nothing)
+    End Sub
+
+    Private Sub btnAktOnline_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAktOnline.Click
+        btnAktOnline.Visible = False
+        MyBase.Cursor = Cursors.WaitCursor
+        timOProgramu.Enabled = True
+    End Sub
+
+    Private Sub timOProgramu_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles timOProgramu.Tick
+        timOProgramu.Enabled = False
+        timOProgramu_ID_mess = 2
+        Try
+            ' Klíč od aktivačního serveru zůstane uložen, jen když jej přijme KontrolaAktivace.
+            My.Computer.Network.DownloadFile(actPointPage, My.Application.Info.DirectoryPath & "\act.txt", Nothing, Nothing, False, 99999, True)
+            Dim původníKlíč As String = ini.ReadString("Activate", "Key", "0100-1000-0000-1111")
+            ini.Write("Activate", "Key", My.Computer.FileSystem.ReadAllText(My.Application.Info.DirectoryPath & "\act.txt").Trim())
+            KontrolaAktivace()
+            If aktivováno = 1 Then
+                timOProgramu_ID_mess = 1
+            Else
+                ini.Write("Activate", "Key", původníKlíč)
+            End If
+        Catch ex As Exception
+        End Try
+        If timOProgramu_ID_mess = 1 Then
+            Toolkit.KryptonMessageBox.Show("Program byl úspěšně aktivován", Text, MessageBoxButtons.OK, MessageBoxIcon.Information)
+        Else
+            Toolkit.KryptonMessageBox.Show("Online aktivace se nezdařila, klíč nebyl ověřen", Text, MessageBoxButtons.OK, MessageBoxIcon.Warning)
+        End If
+        MyBase.Cursor = Cursors.Default
+        btnAktOnline.Visible = True
     End Sub
 
 End Class

@@ -380,4 +380,191 @@ Partial Public Class Form1
         End If
     End Sub
 
+    ''' <summary>
+    ''' Rychlý přehled: jednotky ze seznamu priorit (jak jej načítá záložka Nastavení) se vyhledají
+    ''' jako v GetAllDriveSize a každá čitelná vyplní další panel; zbylé panely se skryjí.
+    ''' </summary>
+    Public Sub ZobrazitDetailníPřehled()
+        Dim panely() As KryptonGroup = {panA01, panA02, panA03, panA04, panA05, panA06, panA07, panA08, panA09, panA10}
+        Dim názvy() As KryptonLabel = {lblName01, lblName02, lblName03, lblName04, lblName05, lblName06, lblName07, lblName08, lblName09, lblName10}
+        Dim celkem() As KryptonLabel = {lblCelkem01, lblCelkem02, lblCelkem03, lblCelkem04, lblCelkem05, lblCelkem06, lblCelkem07, lblCelkem08, lblCelkem09, lblCelkem10}
+        Dim obsazeno() As KryptonLabel = {lblObsazeno01, lblObsazeno02, lblObsazeno03, lblObsazeno04, lblObsazeno05, lblObsazeno06, lblObsazeno07, lblObsazeno08, lblObsazeno09, lblObsazeno10}
+        Dim volné() As KryptonLabel = {lblVolné01, lblVolné02, lblVolné03, lblVolné04, lblVolné05, lblVolné06, lblVolné07, lblVolné08, lblVolné09, lblVolné10}
+        Dim poměry() As ProgressBarControl = {lblPomer01, lblPomer02, lblPomer03, lblPomer04, lblPomer05, lblPomer06, lblPomer07, lblPomer08, lblPomer09, lblPomer10}
+        Dim ikony() As DevExpress.XtraEditors.Controls.ImageSlider = {imgSlide01, imgSlide02, imgSlide03, imgSlide04, imgSlide05, imgSlide06, imgSlide07, imgSlide08, imgSlide09, imgSlide10}
+        Dim písmena() As KryptonLabel = {lnlPísmeno01, lnlPísmeno02, lnlPísmeno03, lnlPísmeno04, lnlPísmeno05, lnlPísmeno06, lnlPísmeno07, lnlPísmeno08, lnlPísmeno09, lnlPísmeno010}
+
+        Dim priority As New List(Of String)
+        For citac As Integer = 0 To 30
+            Dim obsluha As String = ini.ReadString("Priority", "no._" & citac, "K99_")
+            If obsluha <> "K99_" Then
+                priority.Add(obsluha)
+            End If
+        Next
+        If priority.Count < 20 Then
+            For písmeno As Integer = Asc("A") To Asc("Z")
+                priority.Add(Chr(písmeno))
+            Next
+        End If
+
+        Dim panel As Integer = 0
+        For Each jednotka As String In priority
+            If panel = panely.Length Then Exit For
+            Try
+                drive = My.Computer.FileSystem.GetDriveInfo(jednotka)
+                Dim obsazenoBajtů As Long = drive.TotalSize - drive.TotalFreeSpace
+                názvy(panel).Text = drive.VolumeLabel
+                celkem(panel).Text = (drive.TotalSize / 1024 ^ 3).ToString("0.0") & " GB"
+                obsazeno(panel).Text = (obsazenoBajtů / 1024 ^ 3).ToString("0.0") & " GB"
+                volné(panel).Text = (drive.TotalFreeSpace / 1024 ^ 3).ToString("0.0") & " GB"
+                poměry(panel).EditValue = Int(100 * obsazenoBajtů / drive.TotalSize)
+                ikony(panel).Images.Clear()
+                ikony(panel).Images.Add(GDS_DriveIcon())
+                písmena(panel).Text = jednotka
+                panely(panel).Visible = True
+                panel += 1
+            Catch ex As Exception  'jednotka neexistuje nebo není připravena
+            End Try
+        Next
+        For zbylý As Integer = panel To panely.Length - 1
+            panely(zbylý).Visible = False
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Klik na panel jednotky nebo na cokoli na něm otevře historii jednotky z toho panelu.
+    ''' </summary>
+    Private Sub panA_Click(sender As Object, e As EventArgs) Handles panA01.Click, panA02.Click, panA03.Click, panA04.Click, panA05.Click, panA06.Click, panA07.Click, _
+            panA08.Click, panA09.Click, panA10.Click, imgSlide01.Click, imgSlide02.Click, imgSlide03.Click, _
+            imgSlide04.Click, imgSlide05.Click, imgSlide06.Click, imgSlide07.Click, imgSlide08.Click, _
+            imgSlide09.Click, imgSlide10.Click, lblName01.Click, lblName02.Click, lblName03.Click, _
+            lblName04.Click, lblName05.Click, lblName06.Click, lblName07.Click, lblName08.Click, _
+            lblName09.Click, lblName10.Click, lblPomer01.Click, lblPomer02.Click, lblPomer03.Click, _
+            lblPomer04.Click, lblPomer05.Click, lblPomer06.Click, lblPomer07.Click, lblPomer08.Click, _
+            lblPomer09.Click, lblPomer10.Click, lblObsazeno01.Click, lblObsazeno02.Click, _
+            lblObsazeno03.Click, lblObsazeno04.Click, lblObsazeno05.Click, lblObsazeno06.Click, _
+            lblObsazeno07.Click, lblObsazeno08.Click, lblObsazeno09.Click, lblObsazeno10.Click, _
+            lblCelkem01.Click, lblCelkem03.Click, lblCelkem04.Click, lblCelkem05.Click, lblCelkem06.Click, _
+            lblCelkem07.Click, lblCelkem08.Click, lblCelkem09.Click, lblCelkem10.Click, lblVolné02.Click, _
+            lblVolné03.Click, lblVolné04.Click, lblVolné05.Click, lblVolné06.Click, lblVolné07.Click, _
+            lblVolné08.Click, lblVolné09.Click, lblVolné10.Click, KryptonLabel20.Click, KryptonLabel21.Click, _
+            KryptonLabel22.Click, KryptonLabel23.Click, KryptonLabel24.Click, KryptonLabel25.Click, _
+            KryptonLabel26.Click, KryptonLabel27.Click, KryptonLabel28.Click, KryptonLabel29.Click, _
+            KryptonLabel30.Click, KryptonLabel31.Click, KryptonLabel33.Click, KryptonLabel34.Click, _
+            KryptonLabel35.Click, KryptonLabel37.Click, KryptonLabel40.Click, KryptonLabel41.Click, _
+            KryptonLabel42.Click, KryptonLabel43.Click, KryptonLabel44.Click, KryptonLabel45.Click, _
+            KryptonLabel46.Click, KryptonLabel47.Click, KryptonLabel52.Click, KryptonLabel53.Click, _
+            KryptonLabel54.Click, KryptonLabel55.Click, KryptonLabel60.Click, KryptonLabel61.Click, _
+            KryptonLabel62.Click, KryptonLabel63.Click, KryptonLabel68.Click, KryptonLabel69.Click, _
+            KryptonLabel70.Click, KryptonLabel71.Click, KryptonLabel76.Click, KryptonLabel77.Click, _
+            KryptonLabel78.Click, KryptonLabel79.Click
+        Dim ovládací As Control = sender
+        For Each písmeno As KryptonLabel In {lnlPísmeno01, lnlPísmeno02, lnlPísmeno03, lnlPísmeno04, lnlPísmeno05, lnlPísmeno06, lnlPísmeno07, lnlPísmeno08, lnlPísmeno09, lnlPísmeno010}
+            If písmeno.Parent Is ovládací.Parent OrElse písmeno.Parent.Parent Is ovládací Then
+                lbDrive.SelectedItem = písmeno.Text
+                XtraTabControl1.SelectedTabPageIndex = 1
+            End If
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Sečte do tempsize velikosti všech souborů ve složce, s podsložkami i souborů v nich.
+    ''' Složka, kterou nelze přečíst, vyvolá výjimku.
+    ''' </summary>
+    Public Function GetFolderSize(ByVal složka As String, ByVal podsložky As Boolean) As Long
+        tempsize = 0
+        For Each soubor As String In Directory.GetFiles(složka, "*", If(podsložky, SearchOption.AllDirectories, SearchOption.TopDirectoryOnly))
+            tempsize += New FileInfo(soubor).Length
+        Next
+        Return tempsize
+    End Function
+
+    Private Sub KryptonButton11_Click(sender As Object, e As EventArgs) Handles KryptonButton11.Click
+        If FolderBrowserDialog1.ShowDialog() = DialogResult.OK Then
+            ' Velikost v MB jako v KryptonButton12_Click je první hodnotou nové složky.
+            iniFolder.Write(FolderBrowserDialog1.SelectedPath, savekontrola, Int((GetFolderSize(FolderBrowserDialog1.SelectedPath, True) / 1024) / 10.24) / 100)
+            SkenovanéSložky()
+        End If
+    End Sub
+
+    Private Sub KryptonButton9_Click(sender As Object, e As EventArgs) Handles KryptonButton9.Click
+        iniFolder.DeleteSection(lbMonitorovanéSložky.SelectedItem)
+        SkenovanéSložky()
+    End Sub
+
+    Private Sub lbMonitorovanéSložky_SelectedValueChanged(sender As Object, e As EventArgs) Handles lbMonitorovanéSložky.SelectedValueChanged
+        ZobrazitHistorii(iniFolder, lbMonitorovanéSložky.SelectedItem, Chart2, 1)
+    End Sub
+
+    Private Sub KryptonButton17_Click(sender As Object, e As EventArgs) Handles KryptonButton17.Click
+        If OpenFileDialog1.ShowDialog() = DialogResult.OK Then
+            ' Velikost souboru se ukládá v bajtech.
+            iniFile.Write(OpenFileDialog1.FileName, savekontrolaFile, New FileInfo(OpenFileDialog1.FileName).Length)
+            SkenovanéSoubory()
+        End If
+    End Sub
+
+    Private Sub KryptonButton16_Click(sender As Object, e As EventArgs) Handles KryptonButton16.Click
+        iniFile.DeleteSection(lbMonitorovanéSoubory.SelectedItem)
+        SkenovanéSoubory()
+    End Sub
+
+    Private Sub lbMonitorovanéSoubory_SelectedValueChanged(sender As Object, e As EventArgs) Handles lbMonitorovanéSoubory.SelectedValueChanged, rbKB.CheckedChanged, rbMB.CheckedChanged
+        ' Přepnutí jednotek překreslí graf vybraného souboru, je-li nějaký vybrán.
+        If lbMonitorovanéSoubory.SelectedIndex >= 0 Then
+            ZobrazitHistorii(iniFile, lbMonitorovanéSoubory.SelectedItem, Chart3, If(rbKB.Checked, 1024, 1024 ^ 2))
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Vykreslí hodnoty sekce složky nebo souboru v pořadí kontrol, každou vydělenou dělitelem.
+    ''' </summary>
+    Private Sub ZobrazitHistorii(ByVal soubor As workIni.IniReader, ByVal sekce As String, ByVal graf As Chart, ByVal dělitel As Double)
+        Dim hodnoty As New List(Of Double)
+        For i As Integer = 0 To 999
+            Dim data As String = soubor.ReadString(sekce, i, "not")
+            If data <> "not" Then
+                hodnoty.Add(data / dělitel)
+            End If
+        Next
+        graf.Series(0).Points.Clear()
+        graf.ChartAreas(0).AxisX.Maximum = hodnoty.Count
+        For Each hodnota As Double In hodnoty
+            graf.Series(0).Points.Add(hodnota)
+        Next
+    End Sub
+
+    Private Sub KryptonButton18_Click(sender As Object, e As EventArgs) Handles KryptonButton18.Click
+        Cursor = Cursors.WaitCursor
+        SkenovanéSoubory()
+        If lbMonitorovanéSoubory.Items.Count = 0 Then
+            Cursor = Cursors.Default
+            If InternCommand <> "HideScann" Then
+                KryptonMessageBox.Show("Kontrolu nelze spustit; nejsou zadány žádné soubory", Text, MessageBoxButtons.OK, MessageBoxIcon.Information)
+                Return
+            End If
+        End If
+        panProcento3.Text = 0
+        If lbMonitorovanéSoubory.Items.Count = 0 Then
+        Else
+            panProcento3.Properties.Maximum = lbMonitorovanéSoubory.Items.Count
+
+            For i As Integer = 0 To lbMonitorovanéSoubory.Items.Count - 1 Step 1
+                Try
+                    ' Velikost souboru v bajtech se uloží pod číslem této kontroly.
+                    iniFile.Write(lbMonitorovanéSoubory.Items.Item(i), savekontrolaFile, New FileInfo(lbMonitorovanéSoubory.Items.Item(i)).Length)
+                Catch exp As Exception
+                    If InternCommand <> "HideScann" Then
+                        KryptonMessageBox.Show("Problém s řádkem " & lbMonitorovanéSoubory.Items.Item(i) & vbNewLine & exp.Message, Text, MessageBoxButtons.OK, MessageBoxIcon.Warning)
+                    End If
+                End Try
+                panProcento3.Text += 1
+                Refresh()
+            Next
+            panProcento3.Text = 100
+            Cursor = Cursors.Default
+            kontrolaSouborůHotova = True
+        End If
+    End Sub
+
 End Class

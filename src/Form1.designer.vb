@@ -4,6 +4,907 @@ Partial Class Form1
     'NOTE: The following procedure is required by the Windows Form Designer
     'It can be modified using the Windows Form Designer.  
     'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(Form1))
+        Me.KryptonManager1 = New ComponentFactory.Krypton.Toolkit.KryptonManager(Me.components)
+        Me.KryptonPanel2 = New ComponentFactory.Krypton.Toolkit.KryptonPanel()
+        Me.XtraTabControl1 = New DevExpress.XtraTab.XtraTabControl()
+        Me.XtraTabPage9 = New DevExpress.XtraTab.XtraTabPage()
+        Me.XtraTabPage10 = New DevExpress.XtraTab.XtraTabPage()
+        Me.panStavProgramu = New ComponentFactory.Krypton.Toolkit.KryptonGroup()
+        Me.KryptonLabel3 = New ComponentFactory.Krypton.Toolkit.KryptonLabel()
+        Me.SlideAktualizace = New DevExpress.XtraEditors.Controls.ImageSlider()
+        Me.KryptonLabel2 = New ComponentFactory.Krypton.Toolkit.KryptonLabel()
+        Me.bgwAktualizace = New System.ComponentModel.BackgroundWorker()
+        Me.timAktualizace = New System.Windows.Forms.Timer(Me.components)
+        Me.timStavProgramu = New System.Windows.Forms.Timer(Me.components)
+        Me.SlideAktivace = New DevExpress.XtraEditors.Controls.ImageSlider()
+        Me.KryptonHeader1 = New ComponentFactory.Krypton.Toolkit.KryptonHeader()
+        Me.ButtonSpecAny1 = New ComponentFactory.Krypton.Toolkit.ButtonSpecAny()
+        Me.btnVyřešit = New ComponentFactory.Krypton.Toolkit.KryptonButton()
+        Me.KryptonGroup1 = New ComponentFactory.Krypton.Toolkit.KryptonGroup()
+        Me.SlideAktual_img = New DevExpress.XtraEditors.Controls.ImageSlider()
+        Me.KryptonHeader2 = New ComponentFactory.Krypton.Toolkit.KryptonHeader()
+        Me.timOProgramu = New System.Windows.Forms.Timer(Me.components)
+        Me.KryptonGroup2 = New ComponentFactory.Krypton.Toolkit.KryptonGroup()
+        Me.SlideAktiv_img = New DevExpress.XtraEditors.Controls.ImageSlider()
+        Me.KryptonHeader3 = New ComponentFactory.Krypton.Toolkit.KryptonHeader()
+        Me.KryptonGroup3 = New ComponentFactory.Krypton.Toolkit.KryptonGroup()
+        Me.KryptonHeader4 = New ComponentFactory.Krypton.Toolkit.KryptonHeader()
+        Me.KryptonBorderEdge1 = New ComponentFactory.Krypton.Toolkit.KryptonBorderEdge()
+        Me.tbActOverMail = New ComponentFactory.Krypton.Toolkit.KryptonTextBox()
+        Me.tbActOverKlic = New ComponentFactory.Krypton.Toolkit.KryptonMaskedTextBox()
+        Me.btnUložitKlíč = New ComponentFactory.Krypton.Toolkit.KryptonButton()
+        Me.KryptonLabel10 = New ComponentFactory.Krypton.Toolkit.KryptonLabel()
+        Me.KryptonLabel9 = New ComponentFactory.Krypton.Toolkit.KryptonLabel()
+        Me.KryptonButton6 = New ComponentFactory.Krypton.Toolkit.KryptonButton()
+        Me.KryptonLabel4 = New ComponentFactory.Krypton.Toolkit.KryptonLabel()
+        Me.btnAktOnline = New ComponentFactory.Krypton.Toolkit.KryptonButton()
+        Me.KryptonLabel1 = New ComponentFactory.Krypton.Toolkit.KryptonLabel()
+        Me.nwebbrowser = New System.Windows.Forms.WebBrowser()
+        Me.KryptonLabel5 = New ComponentFactory.Krypton.Toolkit.KryptonLabel()
+        Me.KryptonLabel6 = New ComponentFactory.Krypton.Toolkit.KryptonLabel()
+        Me.KryptonLabel7 = New ComponentFactory.Krypton.Toolkit.KryptonLabel()
+        Me.KryptonLabel8 = New ComponentFactory.Krypton.Toolkit.KryptonLabel()
+        Me.KryptonLabel11 = New ComponentFactory.Krypton.Toolkit.KryptonLabel()
+        Me.btnAktualizovat = New ComponentFactory.Krypton.Toolkit.KryptonButton()
+        Me.lblAktualizovat = New ComponentFactory.Krypton.Toolkit.KryptonLabel()
+        Me.KryptonGroup4 = New ComponentFactory.Krypton.Toolkit.KryptonGroup()
+        Me.KryptonLabel12 = New ComponentFactory.Krypton.Toolkit.KryptonLabel()
+        Me.ImageSlider1 = New DevExpress.XtraEditors.Controls.ImageSlider()
+        Me.KryptonHeader5 = New ComponentFactory.Krypton.Toolkit.KryptonHeader()
+        Me.KryptonButton1 = New ComponentFactory.Krypton.Toolkit.KryptonButton()
+        Me.KryptonGroup5 = New ComponentFactory.Krypton.Toolkit.KryptonGroup()
+        Me.ImageSlider3 = New DevExpress.XtraEditors.Controls.ImageSlider()
+        Me.KryptonHeader6 = New ComponentFactory.Krypton.Toolkit.KryptonHeader()
+        Me.ImageSlider2 = New DevExpress.XtraEditors.Controls.ImageSlider()
+        Me.KryptonLabel17 = New ComponentFactory.Krypton.Toolkit.KryptonLabel()
+        Me.KryptonLabel14 = New ComponentFactory.Krypton.Toolkit.KryptonLabel()
+        Me.chbGrEff = New ComponentFactory.Krypton.Toolkit.KryptonCheckBox()
+        Me.tbPrůhlednost = New ComponentFactory.Krypton.Toolkit.KryptonTrackBar()
+        Me.chbOnTop = New ComponentFactory.Krypton.Toolkit.KryptonCheckBox()
+        Me.KryptonLabel13 = New ComponentFactory.Krypton.Toolkit.KryptonLabel()
+        Me.chbOnTask = New ComponentFactory.Krypton.Toolkit.KryptonCheckBox()
+        Me.KryptonLabel16 = New ComponentFactory.Krypton.Toolkit.KryptonLabel()
+        Me.KryptonLinkLabel1 = New ComponentFactory.Krypton.Toolkit.KryptonLinkLabel()
+        Me.KryptonLabel15 = New ComponentFactory.Krypton.Toolkit.KryptonLabel()
+        Me.KryptonLabel18 = New ComponentFactory.Krypton.Toolkit.KryptonLabel()
+        Me.KryptonLabel19 = New ComponentFactory.Krypton.Toolkit.KryptonLabel()
+        Me.PictureBox1 = New System.Windows.Forms.PictureBox()
+        Me.KryptonButton2 = New ComponentFactory.Krypton.Toolkit.KryptonButton()
+        Me.lblOnlineAktivace = New ComponentFactory.Krypton.Toolkit.KryptonLabel()
+        Me.XtraTabPage1 = New DevExpress.XtraTab.XtraTabPage()
+        Me.XtraTabPage2 = New DevExpress.XtraTab.XtraTabPage()
+        Me.XtraTabPage3 = New DevExpress.XtraTab.XtraTabPage()
+        Me.XtraTabPage4 = New DevExpress.XtraTab.XtraTabPage()
+        Me.KryptonGroup15 = New ComponentFactory.Krypton.Toolkit.KryptonGroup()
+        Me.KryptonTextBox2 = New ComponentFactory.Krypton.Toolkit.KryptonTextBox()
+        Me.KryptonHeader15 = New ComponentFactory.Krypton.Toolkit.KryptonHeader()
+        Me.ButtonSpecAny4 = New ComponentFactory.Krypton.Toolkit.ButtonSpecAny()
+        Me.KryptonGroup17 = New ComponentFactory.Krypton.Toolkit.KryptonGroup()
+        Me.WebBrowser2 = New System.Windows.Forms.WebBrowser()
+        Me.KryptonPalette1 = New ComponentFactory.Krypton.Toolkit.KryptonPalette(Me.components)
+        Me.timNeaktivováno = New System.Windows.Forms.Timer(Me.components)
+        Me.KryptonGroup6 = New ComponentFactory.Krypton.Toolkit.KryptonGroup()
+        Me.panA01 = New ComponentFactory.Krypton.Toolkit.KryptonGroup()
+        Me.imgSlide01 = New DevExpress.XtraEditors.Controls.ImageSlider()
+        Me.lblCelkem01 = New ComponentFactory.Krypton.Toolkit.KryptonLabel()
+        Me.lblVolné01 = New ComponentFactory.Krypton.Toolkit.KryptonLabel()
+        Me.lblObsazeno01 = New ComponentFactory.Krypton.Toolkit.KryptonLabel()
+        Me.KryptonHeader7 = New ComponentFactory.Krypton.Toolkit.KryptonHeader()
+        Me.lblName01 = New ComponentFactory.Krypton.Toolkit.KryptonLabel()
+        Me.KryptonLabel21 = New ComponentFactory.Krypton.Toolkit.KryptonLabel()
+        Me.KryptonLabel22 = New ComponentFactory.Krypton.Toolkit.KryptonLabel()
+        Me.KryptonLabel23 = New ComponentFactory.Krypton.Toolkit.KryptonLabel()
+        Me.KryptonLabel25 = New ComponentFactory.Krypton.Toolkit.KryptonLabel()
+        Me.lblPomer01 = New DevExpress.XtraEditors.ProgressBarControl()
+        Me.panA04 = New ComponentFactory.Krypton.Toolkit.KryptonGroup()
+        Me.lblPomer04 = New DevExpress.XtraEditors.ProgressBarControl()
+        Me.KryptonLabel44 = New ComponentFactory.Krypton.Toolkit.KryptonLabel()
+        Me.KryptonLabel45 = New ComponentFactory.Krypton.Toolkit.KryptonLabel()
+        Me.KryptonLabel46 = New ComponentFactory.Krypton.Toolkit.KryptonLabel()
+        Me.KryptonLabel47 = New ComponentFactory.Krypton.Toolkit.KryptonLabel()
+        Me.lblName04 = New ComponentFactory.Krypton.Toolkit.KryptonLabel()
+        Me.imgSlide04 = New DevExpress.XtraEditors.Controls.ImageSlider()
+        Me.lblCelkem04 = New ComponentFactory.Krypton.Toolkit.KryptonLabel()
+        Me.lblVolné04 = New ComponentFactory.Krypton.Toolkit.KryptonLabel()
+        Me.lblObsazeno04 = New ComponentFactory.Krypton.Toolkit.KryptonLabel()
+        Me.panA03 = New ComponentFactory.Krypton.Toolkit.KryptonGroup()
+        Me.lblPomer03 = New DevExpress.XtraEditors.ProgressBarControl()
+        Me.KryptonLabel33 = New ComponentFactory.Krypton.Toolkit.KryptonLabel()
+        Me.KryptonLabel34 = New ComponentFactory.Krypton.Toolkit.KryptonLabel()
+        Me.KryptonLabel35 = New ComponentFactory.Krypton.Toolkit.KryptonLabel()
+        Me.KryptonLabel37 = New ComponentFactory.Krypton.Toolkit.KryptonLabel()
+        Me.lblName03 = New ComponentFactory.Krypton.Toolkit.KryptonLabel()
+        Me.imgSlide03 = New DevExpress.XtraEditors.Controls.ImageSlider()
+        Me.lblCelkem03 = New ComponentFactory.Krypton.Toolkit.KryptonLabel()
+        Me.lblVolné03 = New ComponentFactory.Krypton.Toolkit.KryptonLabel()
+        Me.lblObsazeno03 = New ComponentFactory.Krypton.Toolkit.KryptonLabel()
+        Me.panA02 = New ComponentFactory.Krypton.Toolkit.KryptonGroup()
+        Me.lblPomer02 = New DevExpress.XtraEditors.ProgressBarControl()
+        Me.KryptonLabel24 = New ComponentFactory.Krypton.Toolkit.KryptonLabel()
+        Me.KryptonLabel26 = New ComponentFactory.Krypton.Toolkit.KryptonLabel()
+        Me.KryptonLabel27 = New ComponentFactory.Krypton.Toolkit.KryptonLabel()
+        Me.KryptonLabel28 = New ComponentFactory.Krypton.Toolkit.KryptonLabel()
+        Me.lblName02 = New ComponentFactory.Krypton.Toolkit.KryptonLabel()
+        Me.imgSlide02 = New DevExpress.XtraEditors.Controls.ImageSlider()
+        Me.lblCelkem02 = New ComponentFactory.Krypton.Toolkit.KryptonLabel()
+        Me.lblVolné02 = New ComponentFactory.Krypton.Toolkit.KryptonLabel()
+        Me.lblObsazeno02 = New ComponentFactory.Krypton.Toolkit.KryptonLabel()
+        Me.FlowLayoutPanel1 = New System.Windows.Forms.FlowLayoutPanel()
+        Me.panA05 = New ComponentFactory.Krypton.Toolkit.KryptonGroup()
+        Me.lblPomer05 = New DevExpress.XtraEditors.ProgressBarControl()
+        Me.KryptonLabel20 = New ComponentFactory.Krypton.Toolkit.KryptonLabel()
+        Me.KryptonLabel29 = New ComponentFactory.Krypton.Toolkit.KryptonLabel()
+        Me.KryptonLabel30 = New ComponentFactory.Krypton.Toolkit.KryptonLabel()
+        Me.KryptonLabel31 = New ComponentFactory.Krypton.Toolkit.KryptonLabel()
+        Me.lblName05 = New ComponentFactory.Krypton.Toolkit.KryptonLabel()
+        Me.imgSlide05 = New DevExpress.XtraEditors.Controls.ImageSlider()
+        Me.lblCelkem05 = New ComponentFactory.Krypton.Toolkit.KryptonLabel()
+        Me.lblVolné05 = New ComponentFactory.Krypton.Toolkit.KryptonLabel()
+        Me.lblObsazeno05 = New ComponentFactory.Krypton.Toolkit.KryptonLabel()
+        Me.panA06 = New ComponentFactory.Krypton.Toolkit.KryptonGroup()
+        Me.lblPomer06 = New DevExpress.XtraEditors.ProgressBarControl()
+        Me.KryptonLabel40 = New ComponentFactory.Krypton.Toolkit.KryptonLabel()
+        Me.KryptonLabel41 = New ComponentFactory.Krypton.Toolkit.KryptonLabel()
+        Me.KryptonLabel42 = New ComponentFactory.Krypton.Toolkit.KryptonLabel()
+        Me.KryptonLabel43 = New ComponentFactory.Krypton.Toolkit.KryptonLabel()
+        Me.lblName06 = New ComponentFactory.Krypton.Toolkit.KryptonLabel()
+        Me.imgSlide06 = New DevExpress.XtraEditors.Controls.ImageSlider()
+        Me.lblCelkem06 = New ComponentFactory.Krypton.Toolkit.KryptonLabel()
+        Me.lblVolné06 = New ComponentFactory.Krypton.Toolkit.KryptonLabel()
+        Me.lblObsazeno06 = New ComponentFactory.Krypton.Toolkit.KryptonLabel()
+        Me.panA07 = New ComponentFactory.Krypton.Toolkit.KryptonGroup()
+        Me.lblPomer07 = New DevExpress.XtraEditors.ProgressBarControl()
+        Me.KryptonLabel52 = New ComponentFactory.Krypton.Toolkit.KryptonLabel()
+        Me.KryptonLabel53 = New ComponentFactory.Krypton.Toolkit.KryptonLabel()
+        Me.KryptonLabel54 = New ComponentFactory.Krypton.Toolkit.KryptonLabel()
+        Me.KryptonLabel55 = New ComponentFactory.Krypton.Toolkit.KryptonLabel()
+        Me.lblName07 = New ComponentFactory.Krypton.Toolkit.KryptonLabel()
+        Me.imgSlide07 = New DevExpress.XtraEditors.Controls.ImageSlider()
+        Me.lblCelkem07 = New ComponentFactory.Krypton.Toolkit.KryptonLabel()
+        Me.lblVolné07 = New ComponentFactory.Krypton.Toolkit.KryptonLabel()
+        Me.lblObsazeno07 = New ComponentFactory.Krypton.Toolkit.KryptonLabel()
+        Me.panA08 = New ComponentFactory.Krypton.Toolkit.KryptonGroup()
+        Me.lblPomer08 = New DevExpress.XtraEditors.ProgressBarControl()
+        Me.KryptonLabel60 = New ComponentFactory.Krypton.Toolkit.KryptonLabel()
+        Me.KryptonLabel61 = New ComponentFactory.Krypton.Toolkit.KryptonLabel()
+        Me.KryptonLabel62 = New ComponentFactory.Krypton.Toolkit.KryptonLabel()
+        Me.KryptonLabel63 = New ComponentFactory.Krypton.Toolkit.KryptonLabel()
+        Me.lblName08 = New ComponentFactory.Krypton.Toolkit.KryptonLabel()
+        Me.imgSlide08 = New DevExpress.XtraEditors.Controls.ImageSlider()
+        Me.lblCelkem08 = New ComponentFactory.Krypton.Toolkit.KryptonLabel()
+        Me.lblVolné08 = New ComponentFactory.Krypton.Toolkit.KryptonLabel()
+        Me.lblObsazeno08 = New ComponentFactory.Krypton.Toolkit.KryptonLabel()
+        Me.panA09 = New ComponentFactory.Krypton.Toolkit.KryptonGroup()
+        Me.lblPomer09 = New DevExpress.XtraEditors.ProgressBarControl()
+        Me.KryptonLabel68 = New ComponentFactory.Krypton.Toolkit.KryptonLabel()
+        Me.KryptonLabel69 = New ComponentFactory.Krypton.Toolkit.KryptonLabel()
+        Me.KryptonLabel70 = New ComponentFactory.Krypton.Toolkit.KryptonLabel()
+        Me.KryptonLabel71 = New ComponentFactory.Krypton.Toolkit.KryptonLabel()
+        Me.lblName09 = New ComponentFactory.Krypton.Toolkit.KryptonLabel()
+        Me.imgSlide09 = New DevExpress.XtraEditors.Controls.ImageSlider()
+        Me.lblCelkem09 = New ComponentFactory.Krypton.Toolkit.KryptonLabel()
+        Me.lblVolné09 = New ComponentFactory.Krypton.Toolkit.KryptonLabel()
+        Me.lblObsazeno09 = New ComponentFactory.Krypton.Toolkit.KryptonLabel()
+        Me.panA10 = New ComponentFactory.Krypton.Toolkit.KryptonGroup()
+        Me.lblPomer10 = New DevExpress.XtraEditors.ProgressBarControl()
+        Me.KryptonLabel76 = New ComponentFactory.Krypton.Toolkit.KryptonLabel()
+        Me.KryptonLabel77 = New ComponentFactory.Krypton.Toolkit.KryptonLabel()
+        Me.KryptonLabel78 = New ComponentFactory.Krypton.Toolkit.KryptonLabel()
+        Me.KryptonLabel79 = New ComponentFactory.Krypton.Toolkit.KryptonLabel()
+        Me.lblName10 = New ComponentFactory.Krypton.Toolkit.KryptonLabel()
+        Me.imgSlide10 = New DevExpress.XtraEditors.Controls.ImageSlider()
+        Me.lblCelkem10 = New ComponentFactory.Krypton.Toolkit.KryptonLabel()
+        Me.lblVolné10 = New ComponentFactory.Krypton.Toolkit.KryptonLabel()
+        Me.lblObsazeno10 = New ComponentFactory.Krypton.Toolkit.KryptonLabel()
+        Me.ListOfDrivers = New ComponentFactory.Krypton.Toolkit.KryptonComboBox()
+        Me.lbDrive = New ComponentFactory.Krypton.Toolkit.KryptonComboBox()
+        Me.KryptonGroup18 = New ComponentFactory.Krypton.Toolkit.KryptonGroup()
+        Me.KryptonButton4 = New ComponentFactory.Krypton.Toolkit.KryptonButton()
+        Me.KryptonListBox1 = New ComponentFactory.Krypton.Toolkit.KryptonListBox()
+        Me.KryptonHeader8 = New ComponentFactory.Krypton.Toolkit.KryptonHeader()
+        Me.KryptonLabel32 = New ComponentFactory.Krypton.Toolkit.KryptonLabel()
+        Me.KryptonButton5 = New ComponentFactory.Krypton.Toolkit.KryptonButton()
+        Me.KryptonButton7 = New ComponentFactory.Krypton.Toolkit.KryptonButton()
+        Me.ButtonSpecAny2 = New ComponentFactory.Krypton.Toolkit.ButtonSpecAny()
+        Me.KryptonLabel38 = New ComponentFactory.Krypton.Toolkit.KryptonLabel()
+        Me.KryptonLabel36 = New ComponentFactory.Krypton.Toolkit.KryptonLabel()
+        Me.lbDatumScannu = New ComponentFactory.Krypton.Toolkit.KryptonComboBox()
+        Me.KryptonRichTextBox1 = New ComponentFactory.Krypton.Toolkit.KryptonRichTextBox()
+        Me.KryptonGroup7 = New ComponentFactory.Krypton.Toolkit.KryptonGroup()
+        Me.KryptonBorderEdge2 = New ComponentFactory.Krypton.Toolkit.KryptonBorderEdge()
+        Me.KryptonLabel48 = New ComponentFactory.Krypton.Toolkit.KryptonLabel()
+        Me.hdHistorieDisku = New ComponentFactory.Krypton.Toolkit.KryptonHeader()
+        Me.Panel1 = New System.Windows.Forms.Panel()
+        Me.KryptonButton8 = New ComponentFactory.Krypton.Toolkit.KryptonButton()
+        Me.KryptonGroup8 = New ComponentFactory.Krypton.Toolkit.KryptonGroup()
+        Me.KryptonLabel39 = New ComponentFactory.Krypton.Toolkit.KryptonLabel()
+        Me.KryptonLabel49 = New ComponentFactory.Krypton.Toolkit.KryptonLabel()
+        Me.PictureBox2 = New System.Windows.Forms.PictureBox()
+        Me.KryptonButton10 = New ComponentFactory.Krypton.Toolkit.KryptonButton()
+        Me.KryptonHeader9 = New ComponentFactory.Krypton.Toolkit.KryptonHeader()
+        Me.panProcento = New DevExpress.XtraEditors.ProgressBarControl()
+        Me.KryptonGroup9 = New ComponentFactory.Krypton.Toolkit.KryptonGroup()
+        Me.lbMonitorovanéSložky = New ComponentFactory.Krypton.Toolkit.KryptonListBox()
+        Me.Chart2 = New System.Windows.Forms.DataVisualization.Charting.Chart()
+        Me.KryptonBorderEdge3 = New ComponentFactory.Krypton.Toolkit.KryptonBorderEdge()
+        Me.KryptonLabel51 = New ComponentFactory.Krypton.Toolkit.KryptonLabel()
+        Me.KryptonHeader10 = New ComponentFactory.Krypton.Toolkit.KryptonHeader()
+        Me.KryptonButton9 = New ComponentFactory.Krypton.Toolkit.KryptonButton()
+        Me.KryptonButton11 = New ComponentFactory.Krypton.Toolkit.KryptonButton()
+        Me.KryptonButton12 = New ComponentFactory.Krypton.Toolkit.KryptonButton()
+        Me.panProcento2 = New DevExpress.XtraEditors.ProgressBarControl()
+        Me.FolderBrowserDialog1 = New System.Windows.Forms.FolderBrowserDialog()
+        Me.KryptonLabel56 = New ComponentFactory.Krypton.Toolkit.KryptonLabel()
+        Me.XtraTabPage5 = New DevExpress.XtraTab.XtraTabPage()
+        Me.KryptonGroup10 = New ComponentFactory.Krypton.Toolkit.KryptonGroup()
+        Me.panProcento3 = New DevExpress.XtraEditors.ProgressBarControl()
+        Me.lbMonitorovanéSoubory = New ComponentFactory.Krypton.Toolkit.KryptonListBox()
+        Me.Chart3 = New System.Windows.Forms.DataVisualization.Charting.Chart()
+        Me.KryptonBorderEdge4 = New ComponentFactory.Krypton.Toolkit.KryptonBorderEdge()
+        Me.KryptonLabel58 = New ComponentFactory.Krypton.Toolkit.KryptonLabel()
+        Me.KryptonHeader11 = New ComponentFactory.Krypton.Toolkit.KryptonHeader()
+        Me.OpenFileDialog1 = New System.Windows.Forms.OpenFileDialog()
+        Me.KryptonLabel59 = New ComponentFactory.Krypton.Toolkit.KryptonLabel()
+        Me.KryptonLabel64 = New ComponentFactory.Krypton.Toolkit.KryptonLabel()
+        Me.Chart1 = New System.Windows.Forms.DataVisualization.Charting.Chart()
+        Me.lnlPísmeno01 = New ComponentFactory.Krypton.Toolkit.KryptonLabel()
+        Me.lnlPísmeno02 = New ComponentFactory.Krypton.Toolkit.KryptonLabel()
+        Me.lnlPísmeno03 = New ComponentFactory.Krypton.Toolkit.KryptonLabel()
+        Me.lnlPísmeno04 = New ComponentFactory.Krypton.Toolkit.KryptonLabel()
+        Me.lnlPísmeno05 = New ComponentFactory.Krypton.Toolkit.KryptonLabel()
+        Me.lnlPísmeno06 = New ComponentFactory.Krypton.Toolkit.KryptonLabel()
+        Me.lnlPísmeno07 = New ComponentFactory.Krypton.Toolkit.KryptonLabel()
+        Me.lnlPísmeno08 = New ComponentFactory.Krypton.Toolkit.KryptonLabel()
+        Me.lnlPísmeno09 = New ComponentFactory.Krypton.Toolkit.KryptonLabel()
+        Me.lnlPísmeno010 = New ComponentFactory.Krypton.Toolkit.KryptonLabel()
+        Me.KryptonBorderEdge6 = New ComponentFactory.Krypton.Toolkit.KryptonBorderEdge()
+        Me.KryptonBorderEdge5 = New ComponentFactory.Krypton.Toolkit.KryptonBorderEdge()
+        Me.KryptonBorderEdge7 = New ComponentFactory.Krypton.Toolkit.KryptonBorderEdge()
+        Me.KryptonBorderEdge8 = New ComponentFactory.Krypton.Toolkit.KryptonBorderEdge()
+        Me.KryptonButton16 = New ComponentFactory.Krypton.Toolkit.KryptonButton()
+        Me.KryptonButton17 = New ComponentFactory.Krypton.Toolkit.KryptonButton()
+        Me.KryptonButton18 = New ComponentFactory.Krypton.Toolkit.KryptonButton()
+        Me.KryptonLabel57 = New ComponentFactory.Krypton.Toolkit.KryptonLabel()
+        Me.rbKB = New ComponentFactory.Krypton.Toolkit.KryptonRadioButton()
+        Me.rbMB = New ComponentFactory.Krypton.Toolkit.KryptonRadioButton()
+        Me.KryptonLabel50 = New ComponentFactory.Krypton.Toolkit.KryptonLabel()
+        Me.KryptonPanel2.SuspendLayout()
+        Me.XtraTabControl1.SuspendLayout()
+        Me.XtraTabPage9.SuspendLayout()
+        Me.XtraTabPage10.SuspendLayout()
+        Me.panStavProgramu.Panel.SuspendLayout()
+        Me.panStavProgramu.SuspendLayout()
+        Me.KryptonGroup1.Panel.SuspendLayout()
+        Me.KryptonGroup1.SuspendLayout()
+        Me.KryptonGroup2.Panel.SuspendLayout()
+        Me.KryptonGroup2.SuspendLayout()
+        Me.KryptonGroup3.Panel.SuspendLayout()
+        Me.KryptonGroup3.SuspendLayout()
+        Me.KryptonGroup4.Panel.SuspendLayout()
+        Me.KryptonGroup4.SuspendLayout()
+        Me.KryptonGroup5.Panel.SuspendLayout()
+        Me.KryptonGroup5.SuspendLayout()
+        Me.XtraTabPage1.SuspendLayout()
+        Me.XtraTabPage2.SuspendLayout()
+        Me.XtraTabPage3.SuspendLayout()
+        Me.XtraTabPage4.SuspendLayout()
+        Me.KryptonGroup15.Panel.SuspendLayout()
+        Me.KryptonGroup15.SuspendLayout()
+        Me.KryptonGroup17.Panel.SuspendLayout()
+        Me.KryptonGroup17.SuspendLayout()
+        Me.KryptonGroup6.Panel.SuspendLayout()
+        Me.KryptonGroup6.SuspendLayout()
+        Me.panA01.Panel.SuspendLayout()
+        Me.panA01.SuspendLayout()
+        Me.panA04.Panel.SuspendLayout()
+        Me.panA04.SuspendLayout()
+        Me.panA03.Panel.SuspendLayout()
+        Me.panA03.SuspendLayout()
+        Me.panA02.Panel.SuspendLayout()
+        Me.panA02.SuspendLayout()
+        Me.FlowLayoutPanel1.SuspendLayout()
+        Me.panA05.Panel.SuspendLayout()
+        Me.panA05.SuspendLayout()
+        Me.panA06.Panel.SuspendLayout()
+        Me.panA06.SuspendLayout()
+        Me.panA07.Panel.SuspendLayout()
+        Me.panA07.SuspendLayout()
+        Me.panA08.Panel.SuspendLayout()
+        Me.panA08.SuspendLayout()
+        Me.panA09.Panel.SuspendLayout()
+        Me.panA09.SuspendLayout()
+        Me.panA10.Panel.SuspendLayout()
+        Me.panA10.SuspendLayout()
+        Me.KryptonGroup18.Panel.SuspendLayout()
+        Me.KryptonGroup18.SuspendLayout()
+        Me.KryptonGroup7.Panel.SuspendLayout()
+        Me.KryptonGroup7.SuspendLayout()
+        Me.Panel1.SuspendLayout()
+        Me.KryptonGroup8.Panel.SuspendLayout()
+        Me.KryptonGroup8.SuspendLayout()
+        Me.KryptonGroup9.Panel.SuspendLayout()
+        Me.KryptonGroup9.SuspendLayout()
+        Me.XtraTabPage5.SuspendLayout()
+        Me.KryptonGroup10.Panel.SuspendLayout()
+        Me.KryptonGroup10.SuspendLayout()
+        Me.SuspendLayout()
+        '
+        'KryptonPanel2
+        '
+        Me.KryptonPanel2.Controls.Add(Me.panStavProgramu)
+        Me.KryptonPanel2.Controls.Add(Me.XtraTabControl1)
+        Me.KryptonPanel2.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.KryptonPanel2.Location = New System.Drawing.Point(0, 0)
+        Me.KryptonPanel2.Name = "KryptonPanel2"
+        Me.KryptonPanel2.Size = New System.Drawing.Size(896, 474)
+        Me.KryptonPanel2.TabIndex = 0
+        '
+        'XtraTabControl1
+        '
+        Me.XtraTabControl1.Location = New System.Drawing.Point(6, 6)
+        Me.XtraTabControl1.Name = "XtraTabControl1"
+        Me.XtraTabControl1.SelectedTabPage = Me.XtraTabPage1
+        Me.XtraTabControl1.Size = New System.Drawing.Size(884, 462)
+        Me.XtraTabControl1.TabIndex = 0
+        Me.XtraTabControl1.TabPages.AddRange(New DevExpress.XtraTab.XtraTabPage() {Me.XtraTabPage1, Me.XtraTabPage2, Me.XtraTabPage3, Me.XtraTabPage5, Me.XtraTabPage9, Me.XtraTabPage4, Me.XtraTabPage10})
+        '
+        'XtraTabPage1
+        '
+        Me.XtraTabPage1.Controls.Add(Me.KryptonGroup6)
+        Me.XtraTabPage1.Name = "XtraTabPage1"
+        Me.XtraTabPage1.Size = New System.Drawing.Size(878, 434)
+        Me.XtraTabPage1.Text = "Rychlý přehled"
+        '
+        'KryptonGroup6
+        '
+        Me.KryptonGroup6.Location = New System.Drawing.Point(11, 11)
+        Me.KryptonGroup6.Name = "KryptonGroup6"
+        '
+        'KryptonGroup6.Panel
+        '
+        Me.KryptonGroup6.Panel.Controls.Add(Me.FlowLayoutPanel1)
+        Me.KryptonGroup6.Panel.Controls.Add(Me.KryptonHeader7)
+        Me.KryptonGroup6.Size = New System.Drawing.Size(858, 416)
+        Me.KryptonGroup6.TabIndex = 28
+        '
+        'FlowLayoutPanel1
+        '
+        Me.FlowLayoutPanel1.AutoScroll = True
+        Me.FlowLayoutPanel1.Controls.Add(Me.panA01)
+        Me.FlowLayoutPanel1.Controls.Add(Me.panA02)
+        Me.FlowLayoutPanel1.Controls.Add(Me.panA03)
+        Me.FlowLayoutPanel1.Controls.Add(Me.panA04)
+        Me.FlowLayoutPanel1.Controls.Add(Me.panA05)
+        Me.FlowLayoutPanel1.Controls.Add(Me.panA06)
+        Me.FlowLayoutPanel1.Controls.Add(Me.panA07)
+        Me.FlowLayoutPanel1.Controls.Add(Me.panA08)
+        Me.FlowLayoutPanel1.Controls.Add(Me.panA09)
+        Me.FlowLayoutPanel1.Controls.Add(Me.panA10)
+        Me.FlowLayoutPanel1.Controls.Add(Me.Panel1)
+        Me.FlowLayoutPanel1.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.FlowLayoutPanel1.FlowDirection = System.Windows.Forms.FlowDirection.TopDown
+        Me.FlowLayoutPanel1.Location = New System.Drawing.Point(0, 30)
+        Me.FlowLayoutPanel1.Name = "FlowLayoutPanel1"
+        Me.FlowLayoutPanel1.Size = New System.Drawing.Size(856, 384)
+        Me.FlowLayoutPanel1.TabIndex = 1
+        Me.FlowLayoutPanel1.WrapContents = False
+        '
+        'panA01
+        '
+        Me.panA01.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.panA01.Location = New System.Drawing.Point(5, 8)
+        Me.panA01.Margin = New System.Windows.Forms.Padding(5, 8, 5, 0)
+        Me.panA01.Name = "panA01"
+        '
+        'panA01.Panel
+        '
+        Me.panA01.Panel.Controls.Add(Me.lnlPísmeno01)
+        Me.panA01.Panel.Controls.Add(Me.lblPomer01)
+        Me.panA01.Panel.Controls.Add(Me.KryptonLabel21)
+        Me.panA01.Panel.Controls.Add(Me.KryptonLabel22)
+        Me.panA01.Panel.Controls.Add(Me.KryptonLabel23)
+        Me.panA01.Panel.Controls.Add(Me.KryptonLabel25)
+        Me.panA01.Panel.Controls.Add(Me.lblName01)
+        Me.panA01.Panel.Controls.Add(Me.imgSlide01)
+        Me.panA01.Panel.Controls.Add(Me.lblCelkem01)
+        Me.panA01.Panel.Controls.Add(Me.lblVolné01)
+        Me.panA01.Panel.Controls.Add(Me.lblObsazeno01)
+        Me.panA01.Size = New System.Drawing.Size(829, 78)
+        Me.panA01.TabIndex = 26
+        Me.panA01.Visible = False
+        '
+        'lnlPísmeno01
+        '
+        Me.lnlPísmeno01.Location = New System.Drawing.Point(806, 3)
+        Me.lnlPísmeno01.Name = "lnlPísmeno01"
+        Me.lnlPísmeno01.Size = New System.Drawing.Size(18, 20)
+        Me.lnlPísmeno01.TabIndex = 34
+        Me.lnlPísmeno01.Values.Text = "A"
+        Me.lnlPísmeno01.Visible = False
+        '
+        'lblPomer01
+        '
+        Me.lblPomer01.EditValue = "0"
+        Me.lblPomer01.Location = New System.Drawing.Point(87, 51)
+        Me.lblPomer01.Name = "lblPomer01"
+        Me.lblPomer01.Properties.LookAndFeel.SkinName = "Office 2010 Blue"
+        Me.lblPomer01.Properties.LookAndFeel.UseDefaultLookAndFeel = False
+        Me.lblPomer01.Properties.ShowTitle = True
+        Me.lblPomer01.Size = New System.Drawing.Size(733, 20)
+        Me.lblPomer01.TabIndex = 32
+        '
+        'KryptonLabel21
+        '
+        Me.KryptonLabel21.Location = New System.Drawing.Point(87, 5)
+        Me.KryptonLabel21.Name = "KryptonLabel21"
+        Me.KryptonLabel21.Size = New System.Drawing.Size(47, 20)
+        Me.KryptonLabel21.TabIndex = 31
+        Me.KryptonLabel21.Values.Text = "Název:"
+        '
+        'KryptonLabel22
+        '
+        Me.KryptonLabel22.Location = New System.Drawing.Point(377, 28)
+        Me.KryptonLabel22.Name = "KryptonLabel22"
+        Me.KryptonLabel22.Size = New System.Drawing.Size(100, 20)
+        Me.KryptonLabel22.TabIndex = 28
+        Me.KryptonLabel22.Values.Text = "Celková velikost:"
+        '
+        'KryptonLabel23
+        '
+        Me.KryptonLabel23.Location = New System.Drawing.Point(87, 28)
+        Me.KryptonLabel23.Name = "KryptonLabel23"
+        Me.KryptonLabel23.Size = New System.Drawing.Size(68, 20)
+        Me.KryptonLabel23.TabIndex = 29
+        Me.KryptonLabel23.Values.Text = "Obsazeno:"
+        '
+        'KryptonLabel25
+        '
+        Me.KryptonLabel25.Location = New System.Drawing.Point(686, 28)
+        Me.KryptonLabel25.Name = "KryptonLabel25"
+        Me.KryptonLabel25.Size = New System.Drawing.Size(78, 20)
+        Me.KryptonLabel25.TabIndex = 30
+        Me.KryptonLabel25.Values.Text = "Volné místo:"
+        '
+        'lblName01
+        '
+        Me.lblName01.LabelStyle = CType(1, ComponentFactory.Krypton.Toolkit.LabelStyle)
+        Me.lblName01.Location = New System.Drawing.Point(140, 5)
+        Me.lblName01.Name = "lblName01"
+        Me.lblName01.Size = New System.Drawing.Size(67, 20)
+        Me.lblName01.TabIndex = 26
+        Me.lblName01.Values.Text = "Kategorie"
+        '
+        'imgSlide01
+        '
+        Me.imgSlide01.Cursor = System.Windows.Forms.Cursors.AppStarting
+        Me.imgSlide01.Enabled = False
+        Me.imgSlide01.Images.Add(CType(resources.GetObject("imgSlide01.Images"), System.Drawing.Image))
+        Me.imgSlide01.LayoutMode = CType(4, DevExpress.Utils.Drawing.ImageLayoutMode)
+        Me.imgSlide01.Location = New System.Drawing.Point(6, 5)
+        Me.imgSlide01.LookAndFeel.SkinName = "Office 2010 Blue"
+        Me.imgSlide01.LookAndFeel.UseDefaultLookAndFeel = False
+        Me.imgSlide01.Name = "imgSlide01"
+        Me.imgSlide01.ScrollButtonFadeAnimationTime = 500000
+        Me.imgSlide01.Size = New System.Drawing.Size(75, 66)
+        Me.imgSlide01.TabIndex = 25
+        Me.imgSlide01.Text = "ImageSlider1"
+        '
+        'lblCelkem01
+        '
+        Me.lblCelkem01.Location = New System.Drawing.Point(477, 28)
+        Me.lblCelkem01.Name = "lblCelkem01"
+        Me.lblCelkem01.Size = New System.Drawing.Size(45, 20)
+        Me.lblCelkem01.TabIndex = 10
+        Me.lblCelkem01.Values.Text = "0,0 GB"
+        '
+        'lblVolné01
+        '
+        Me.lblVolné01.Location = New System.Drawing.Point(760, 28)
+        Me.lblVolné01.Name = "lblVolné01"
+        Me.lblVolné01.Size = New System.Drawing.Size(45, 20)
+        Me.lblVolné01.TabIndex = 13
+        Me.lblVolné01.Values.Text = "0,0 GB"
+        '
+        'lblObsazeno01
+        '
+        Me.lblObsazeno01.Location = New System.Drawing.Point(161, 28)
+        Me.lblObsazeno01.Name = "lblObsazeno01"
+        Me.lblObsazeno01.Size = New System.Drawing.Size(45, 20)
+        Me.lblObsazeno01.TabIndex = 15
+        Me.lblObsazeno01.Values.Text = "0,0 GB"
+        '
+        'panA02
+        '
+        Me.panA02.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.panA02.Location = New System.Drawing.Point(5, 94)
+        Me.panA02.Margin = New System.Windows.Forms.Padding(5, 8, 5, 0)
+        Me.panA02.Name = "panA02"
+        '
+        'panA02.Panel
+        '
+        Me.panA02.Panel.Controls.Add(Me.lnlPísmeno02)
+        Me.panA02.Panel.Controls.Add(Me.lblPomer02)
+        Me.panA02.Panel.Controls.Add(Me.KryptonLabel24)
+        Me.panA02.Panel.Controls.Add(Me.KryptonLabel26)
+        Me.panA02.Panel.Controls.Add(Me.KryptonLabel27)
+        Me.panA02.Panel.Controls.Add(Me.KryptonLabel28)
+        Me.panA02.Panel.Controls.Add(Me.lblName02)
+        Me.panA02.Panel.Controls.Add(Me.imgSlide02)
+        Me.panA02.Panel.Controls.Add(Me.lblCelkem02)
+        Me.panA02.Panel.Controls.Add(Me.lblVolné02)
+        Me.panA02.Panel.Controls.Add(Me.lblObsazeno02)
+        Me.panA02.Size = New System.Drawing.Size(829, 78)
+        Me.panA02.TabIndex = 27
+        Me.panA02.Visible = False
+        '
+        'lnlPísmeno02
+        '
+        Me.lnlPísmeno02.Location = New System.Drawing.Point(806, 3)
+        Me.lnlPísmeno02.Name = "lnlPísmeno02"
+        Me.lnlPísmeno02.Size = New System.Drawing.Size(18, 20)
+        Me.lnlPísmeno02.TabIndex = 34
+        Me.lnlPísmeno02.Values.Text = "A"
+        Me.lnlPísmeno02.Visible = False
+        '
+        'lblPomer02
+        '
+        Me.lblPomer02.EditValue = "0"
+        Me.lblPomer02.Location = New System.Drawing.Point(87, 51)
+        Me.lblPomer02.Name = "lblPomer02"
+        Me.lblPomer02.Properties.LookAndFeel.SkinName = "Office 2010 Blue"
+        Me.lblPomer02.Properties.LookAndFeel.UseDefaultLookAndFeel = False
+        Me.lblPomer02.Properties.ShowTitle = True
+        Me.lblPomer02.Size = New System.Drawing.Size(733, 20)
+        Me.lblPomer02.TabIndex = 32
+        '
+        'KryptonLabel24
+        '
+        Me.KryptonLabel24.Location = New System.Drawing.Point(87, 5)
+        Me.KryptonLabel24.Name = "KryptonLabel24"
+        Me.KryptonLabel24.Size = New System.Drawing.Size(47, 20)
+        Me.KryptonLabel24.TabIndex = 31
+        Me.KryptonLabel24.Values.Text = "Název:"
+        '
+        'KryptonLabel26
+        '
+        Me.KryptonLabel26.Location = New System.Drawing.Point(377, 28)
+        Me.KryptonLabel26.Name = "KryptonLabel26"
+        Me.KryptonLabel26.Size = New System.Drawing.Size(100, 20)
+        Me.KryptonLabel26.TabIndex = 28
+        Me.KryptonLabel26.Values.Text = "Celková velikost:"
+        '
+        'KryptonLabel27
+        '
+        Me.KryptonLabel27.Location = New System.Drawing.Point(87, 28)
+        Me.KryptonLabel27.Name = "KryptonLabel27"
+        Me.KryptonLabel27.Size = New System.Drawing.Size(68, 20)
+        Me.KryptonLabel27.TabIndex = 29
+        Me.KryptonLabel27.Values.Text = "Obsazeno:"
+        '
+        'KryptonLabel28
+        '
+        Me.KryptonLabel28.Location = New System.Drawing.Point(686, 28)
+        Me.KryptonLabel28.Name = "KryptonLabel28"
+        Me.KryptonLabel28.Size = New System.Drawing.Size(78, 20)
+        Me.KryptonLabel28.TabIndex = 30
+        Me.KryptonLabel28.Values.Text = "Volné místo:"
+        '
+        'lblName02
+        '
+        Me.lblName02.LabelStyle = CType(1, ComponentFactory.Krypton.Toolkit.LabelStyle)
+        Me.lblName02.Location = New System.Drawing.Point(140, 5)
+        Me.lblName02.Name = "lblName02"
+        Me.lblName02.Size = New System.Drawing.Size(67, 20)
+        Me.lblName02.TabIndex = 26
+        Me.lblName02.Values.Text = "Kategorie"
+        '
+        'imgSlide02
+        '
+        Me.imgSlide02.Cursor = System.Windows.Forms.Cursors.AppStarting
+        Me.imgSlide02.Enabled = False
+        Me.imgSlide02.Images.Add(CType(resources.GetObject("imgSlide02.Images"), System.Drawing.Image))
+        Me.imgSlide02.LayoutMode = CType(4, DevExpress.Utils.Drawing.ImageLayoutMode)
+        Me.imgSlide02.Location = New System.Drawing.Point(6, 5)
+        Me.imgSlide02.LookAndFeel.SkinName = "Office 2010 Blue"
+        Me.imgSlide02.LookAndFeel.UseDefaultLookAndFeel = False
+        Me.imgSlide02.Name = "imgSlide02"
+        Me.imgSlide02.ScrollButtonFadeAnimationTime = 500000
+        Me.imgSlide02.Size = New System.Drawing.Size(75, 66)
+        Me.imgSlide02.TabIndex = 25
+        Me.imgSlide02.Text = "ImageSlider1"
+        '
+        'lblCelkem02
+        '
+        Me.lblCelkem02.Location = New System.Drawing.Point(477, 28)
+        Me.lblCelkem02.Name = "lblCelkem02"
+        Me.lblCelkem02.Size = New System.Drawing.Size(45, 20)
+        Me.lblCelkem02.TabIndex = 10
+        Me.lblCelkem02.Values.Text = "0,0 GB"
+        '
+        'lblVolné02
+        '
+        Me.lblVolné02.Location = New System.Drawing.Point(760, 28)
+        Me.lblVolné02.Name = "lblVolné02"
+        Me.lblVolné02.Size = New System.Drawing.Size(45, 20)
+        Me.lblVolné02.TabIndex = 13
+        Me.lblVolné02.Values.Text = "0,0 GB"
+        '
+        'lblObsazeno02
+        '
+        Me.lblObsazeno02.Location = New System.Drawing.Point(161, 28)
+        Me.lblObsazeno02.Name = "lblObsazeno02"
+        Me.lblObsazeno02.Size = New System.Drawing.Size(45, 20)
+        Me.lblObsazeno02.TabIndex = 15
+        Me.lblObsazeno02.Values.Text = "0,0 GB"
+        '
+        'panA03
+        '
+        Me.panA03.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.panA03.Location = New System.Drawing.Point(5, 180)
+        Me.panA03.Margin = New System.Windows.Forms.Padding(5, 8, 5, 0)
+        InitializeComponentPart2()
+        InitializeComponentPart3()
+        InitializeComponentPart4()
+        '
+        'KryptonLabel11
+        '
+        Me.KryptonLabel11.Size = New System.Drawing.Size(120, 20)
+        Me.KryptonLabel11.TabIndex = 9
+        Me.KryptonLabel11.Values.Text = "Kontrola aktualizací"
+        '
+        'SlideAktual_img
+        '
+        Me.SlideAktual_img.Cursor = System.Windows.Forms.Cursors.AppStarting
+        Me.SlideAktual_img.Enabled = False
+        Me.SlideAktual_img.Images.Add(CType(resources.GetObject("SlideAktual_img.Images"), System.Drawing.Image))
+        Me.SlideAktual_img.LayoutMode = CType(4, DevExpress.Utils.Drawing.ImageLayoutMode)
+        Me.SlideAktual_img.Location = New System.Drawing.Point(13, 41)
+        Me.SlideAktual_img.LookAndFeel.SkinName = "Office 2010 Blue"
+        Me.SlideAktual_img.LookAndFeel.UseDefaultLookAndFeel = False
+        Me.SlideAktual_img.Name = "SlideAktual_img"
+        Me.SlideAktual_img.ScrollButtonFadeAnimationTime = 500000
+        Me.SlideAktual_img.Size = New System.Drawing.Size(110, 77)
+        Me.SlideAktual_img.TabIndex = 8
+        Me.SlideAktual_img.Text = "ImageSlider1"
+        '
+        'KryptonHeader2
+        '
+        Me.KryptonHeader2.Dock = System.Windows.Forms.DockStyle.Top
+        Me.KryptonHeader2.Location = New System.Drawing.Point(0, 0)
+        Me.KryptonHeader2.Name = "KryptonHeader2"
+        Me.KryptonHeader2.Size = New System.Drawing.Size(293, 30)
+        Me.KryptonHeader2.StateCommon.Back.Color2 = System.Drawing.Color.FromArgb(CType(CType(188, Byte), Integer), CType(CType(207, Byte), Integer), CType(CType(231, Byte), Integer))
+        Me.KryptonHeader2.TabIndex = 0
+        Me.KryptonHeader2.Values.Description = ""
+        Me.KryptonHeader2.Values.Heading = "Aktualizace"
+        Me.KryptonHeader2.Values.Image = Nothing
+        '
+        'panStavProgramu
+        '
+        Me.panStavProgramu.Location = New System.Drawing.Point(584, 290)
+        Me.panStavProgramu.Name = "panStavProgramu"
+        '
+        'panStavProgramu.Panel
+        '
+        Me.panStavProgramu.Panel.Controls.Add(Me.KryptonButton2)
+        Me.panStavProgramu.Panel.Controls.Add(Me.btnVyřešit)
+        Me.panStavProgramu.Panel.Controls.Add(Me.SlideAktivace)
+        Me.panStavProgramu.Panel.Controls.Add(Me.KryptonLabel3)
+        Me.panStavProgramu.Panel.Controls.Add(Me.SlideAktualizace)
+        Me.panStavProgramu.Panel.Controls.Add(Me.KryptonLabel2)
+        Me.panStavProgramu.Panel.Controls.Add(Me.KryptonHeader1)
+        Me.panStavProgramu.Size = New System.Drawing.Size(300, 170)
+        Me.panStavProgramu.TabIndex = 1
+        Me.panStavProgramu.Visible = False
+        '
+        'KryptonButton2
+        '
+        Me.KryptonButton2.Location = New System.Drawing.Point(191, 134)
+        Me.KryptonButton2.Name = "KryptonButton2"
+        Me.KryptonButton2.Size = New System.Drawing.Size(95, 25)
+        Me.KryptonButton2.TabIndex = 6
+        Me.KryptonButton2.TabStop = False
+        Me.KryptonButton2.Values.Text = "Zavřít"
+        '
+        'btnVyřešit
+        '
+        Me.btnVyřešit.Enabled = False
+        Me.btnVyřešit.Location = New System.Drawing.Point(90, 134)
+        Me.btnVyřešit.Name = "btnVyřešit"
+        Me.btnVyřešit.Size = New System.Drawing.Size(95, 25)
+        Me.btnVyřešit.TabIndex = 5
+        Me.btnVyřešit.TabStop = False
+        Me.btnVyřešit.Values.Text = "Vyřešit"
+        '
+        'SlideAktivace
+        '
+        Me.SlideAktivace.Cursor = System.Windows.Forms.Cursors.AppStarting
+        Me.SlideAktivace.Enabled = False
+        Me.SlideAktivace.Images.Add(CType(resources.GetObject("SlideAktivace.Images"), System.Drawing.Image))
+        Me.SlideAktivace.LayoutMode = CType(4, DevExpress.Utils.Drawing.ImageLayoutMode)
+        Me.SlideAktivace.Location = New System.Drawing.Point(13, 86)
+        Me.SlideAktivace.LookAndFeel.SkinName = "Office 2010 Blue"
+        Me.SlideAktivace.LookAndFeel.UseDefaultLookAndFeel = False
+        Me.SlideAktivace.Name = "SlideAktivace"
+        Me.SlideAktivace.ScrollButtonFadeAnimationTime = 500000
+        Me.SlideAktivace.Size = New System.Drawing.Size(40, 40)
+        Me.SlideAktivace.TabIndex = 4
+        Me.SlideAktivace.Text = "ImageSlider1"
+        '
+        'KryptonLabel3
+        '
+        Me.KryptonLabel3.Location = New System.Drawing.Point(60, 90)
+        Me.KryptonLabel3.Name = "KryptonLabel3"
+        Me.KryptonLabel3.Size = New System.Drawing.Size(56, 20)
+        Me.KryptonLabel3.TabIndex = 3
+        Me.KryptonLabel3.Values.Text = "Aktivace"
+        '
+        'SlideAktualizace
+        '
+        Me.SlideAktualizace.Cursor = System.Windows.Forms.Cursors.AppStarting
+        Me.SlideAktualizace.Enabled = False
+        Me.SlideAktualizace.Images.Add(CType(resources.GetObject("SlideAktualizace.Images"), System.Drawing.Image))
+        Me.SlideAktualizace.LayoutMode = CType(4, DevExpress.Utils.Drawing.ImageLayoutMode)
+        Me.SlideAktualizace.Location = New System.Drawing.Point(13, 40)
+        Me.SlideAktualizace.LookAndFeel.SkinName = "Office 2010 Blue"
+        Me.SlideAktualizace.LookAndFeel.UseDefaultLookAndFeel = False
+        Me.SlideAktualizace.Name = "SlideAktualizace"
+        Me.SlideAktualizace.ScrollButtonFadeAnimationTime = 500000
+        Me.SlideAktualizace.Size = New System.Drawing.Size(40, 40)
+        Me.SlideAktualizace.TabIndex = 2
+        Me.SlideAktualizace.Text = "ImageSlider1"
+        '
+        'KryptonLabel2
+        '
+        Me.KryptonLabel2.Location = New System.Drawing.Point(60, 44)
+        Me.KryptonLabel2.Name = "KryptonLabel2"
+        Me.KryptonLabel2.Size = New System.Drawing.Size(75, 20)
+        Me.KryptonLabel2.TabIndex = 1
+        Me.KryptonLabel2.Values.Text = "Aktualizace"
+        '
+        'KryptonHeader1
+        '
+        Me.KryptonHeader1.ButtonSpecs.AddRange(New ComponentFactory.Krypton.Toolkit.ButtonSpecAny() {Me.ButtonSpecAny1})
+        Me.KryptonHeader1.Dock = System.Windows.Forms.DockStyle.Top
+        Me.KryptonHeader1.Location = New System.Drawing.Point(0, 0)
+        Me.KryptonHeader1.Name = "KryptonHeader1"
+        Me.KryptonHeader1.Size = New System.Drawing.Size(298, 30)
+        Me.KryptonHeader1.TabIndex = 0
+        Me.KryptonHeader1.Values.Description = ""
+        Me.KryptonHeader1.Values.Heading = "Stav programu"
+        Me.KryptonHeader1.Values.Image = Nothing
+        '
+        'ButtonSpecAny1
+        '
+        Me.ButtonSpecAny1.Style = CType(15, ComponentFactory.Krypton.Toolkit.PaletteButtonStyle)
+        Me.ButtonSpecAny1.Text = "Zavřít"
+        Me.ButtonSpecAny1.UniqueName = "FA901C2581D443129092A51406F920ED"
+        '
+        'timAktualizace
+        '
+        Me.timAktualizace.Enabled = True
+        Me.timAktualizace.Interval = 3000
+        '
+        'timStavProgramu
+        '
+        Me.timStavProgramu.Interval = 1000
+        '
+        'timOProgramu
+        '
+        Me.timOProgramu.Interval = 1000
+        '
+        'timNeaktivováno
+        '
+        Me.timNeaktivováno.Enabled = True
+        Me.timNeaktivováno.Interval = 600000
+        '
+        'OpenFileDialog1
+        '
+        Me.OpenFileDialog1.FileName = ""
+        '
+        'Form1
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(896, 474)
+        Me.Controls.Add(Me.KryptonPanel2)
+        Me.Name = "Form1"
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.Manual
+        Me.Text = "Gold! DriveSpace"
+        Me.panStavProgramu.Panel.ResumeLayout(False)
+        Me.panStavProgramu.Panel.PerformLayout()
+        Me.panStavProgramu.ResumeLayout(False)
+        Me.KryptonGroup1.Panel.ResumeLayout(False)
+        Me.KryptonGroup1.Panel.PerformLayout()
+        Me.KryptonGroup1.ResumeLayout(False)
+        Me.KryptonGroup2.Panel.ResumeLayout(False)
+        Me.KryptonGroup2.Panel.PerformLayout()
+        Me.KryptonGroup2.ResumeLayout(False)
+        Me.KryptonGroup3.Panel.ResumeLayout(False)
+        Me.KryptonGroup3.Panel.PerformLayout()
+        Me.KryptonGroup3.ResumeLayout(False)
+        Me.KryptonGroup4.Panel.ResumeLayout(False)
+        Me.KryptonGroup4.Panel.PerformLayout()
+        Me.KryptonGroup4.ResumeLayout(False)
+        Me.KryptonGroup5.Panel.ResumeLayout(False)
+        Me.KryptonGroup5.Panel.PerformLayout()
+        Me.KryptonGroup5.ResumeLayout(False)
+        Me.KryptonGroup15.Panel.ResumeLayout(False)
+        Me.KryptonGroup15.Panel.PerformLayout()
+        Me.KryptonGroup15.ResumeLayout(False)
+        Me.KryptonGroup17.Panel.ResumeLayout(False)
+        Me.KryptonGroup17.Panel.PerformLayout()
+        Me.KryptonGroup17.ResumeLayout(False)
+        Me.KryptonGroup6.Panel.ResumeLayout(False)
+        Me.KryptonGroup6.Panel.PerformLayout()
+        Me.KryptonGroup6.ResumeLayout(False)
+        Me.panA01.Panel.ResumeLayout(False)
+        Me.panA01.Panel.PerformLayout()
+        Me.panA01.ResumeLayout(False)
+        Me.panA04.Panel.ResumeLayout(False)
+        Me.panA04.Panel.PerformLayout()
+        Me.panA04.ResumeLayout(False)
+        Me.panA03.Panel.ResumeLayout(False)
+        Me.panA03.Panel.PerformLayout()
+        Me.panA03.ResumeLayout(False)
+        Me.panA02.Panel.ResumeLayout(False)
+        Me.panA02.Panel.PerformLayout()
+        Me.panA02.ResumeLayout(False)
+        Me.panA05.Panel.ResumeLayout(False)
+        Me.panA05.Panel.PerformLayout()
+        Me.panA05.ResumeLayout(False)
+        Me.panA06.Panel.ResumeLayout(False)
+        Me.panA06.Panel.PerformLayout()
+        Me.panA06.ResumeLayout(False)
+        Me.panA07.Panel.ResumeLayout(False)
+        Me.panA07.Panel.PerformLayout()
+        Me.panA07.ResumeLayout(False)
+        Me.panA08.Panel.ResumeLayout(False)
+        Me.panA08.Panel.PerformLayout()
+        Me.panA08.ResumeLayout(False)
+        Me.panA09.Panel.ResumeLayout(False)
+        Me.panA09.Panel.PerformLayout()
+        Me.panA09.ResumeLayout(False)
+        Me.panA10.Panel.ResumeLayout(False)
+        Me.panA10.Panel.PerformLayout()
+        Me.panA10.ResumeLayout(False)
+        Me.KryptonGroup18.Panel.ResumeLayout(False)
+        Me.KryptonGroup18.Panel.PerformLayout()
+        Me.KryptonGroup18.ResumeLayout(False)
+        Me.KryptonGroup7.Panel.ResumeLayout(False)
+        Me.KryptonGroup7.Panel.PerformLayout()
+        Me.KryptonGroup7.ResumeLayout(False)
+        Me.KryptonGroup8.Panel.ResumeLayout(False)
+        Me.KryptonGroup8.Panel.PerformLayout()
+        Me.KryptonGroup8.ResumeLayout(False)
+        Me.KryptonGroup9.Panel.ResumeLayout(False)
+        Me.KryptonGroup9.Panel.PerformLayout()
+        Me.KryptonGroup9.ResumeLayout(False)
+        Me.KryptonGroup10.Panel.ResumeLayout(False)
+        Me.KryptonGroup10.Panel.PerformLayout()
+        Me.KryptonGroup10.ResumeLayout(False)
+        Me.FlowLayoutPanel1.ResumeLayout(False)
+        Me.Panel1.ResumeLayout(False)
+        Me.XtraTabPage9.ResumeLayout(False)
+        Me.XtraTabPage10.ResumeLayout(False)
+        Me.XtraTabPage1.ResumeLayout(False)
+        Me.XtraTabPage2.ResumeLayout(False)
+        Me.XtraTabPage3.ResumeLayout(False)
+        Me.XtraTabPage4.ResumeLayout(False)
+        Me.XtraTabPage5.ResumeLayout(False)
+        Me.XtraTabControl1.ResumeLayout(False)
+        Me.KryptonPanel2.ResumeLayout(False)
+        Me.ResumeLayout(False)
+
+    End Sub
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
 
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponentPart2()
