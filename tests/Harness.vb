@@ -21,6 +21,8 @@ Public Class RunningProgram
         WriteFile("set.ini", setIni)
         WriteFile("FSize.ini", fSizeIni)
         WriteFile("FiSize.ini", fiSizeIni)
+        ' The pointer waits in the corner of the screen, where no window takes its movements.
+        Cursor.Position = New Drawing.Point(Screen.PrimaryScreen.Bounds.Right - 1, Screen.PrimaryScreen.Bounds.Bottom - 1)
         Form = New Form1()
         Dim shown As Boolean = False
         AddHandler Form.Shown, Sub() shown = True
@@ -77,21 +79,6 @@ Public Class RunningProgram
             action()
         End Using
         Return said
-    End Function
-
-    ''' <summary>The address that the action hands to the browser stand-in in stubs/.</summary>
-    Public Shared Function OpenedAddress(action As Action) As String
-        Dim log As String = Path.Combine(ProgramFolder, "xdg-open.log")
-        File.Delete(log)
-        Environment.SetEnvironmentVariable("XDG_OPEN_LOG", log)
-        Dim stubs As String = ProgramFolder
-        Do Until File.Exists(Path.Combine(stubs, "stubs", "xdg-open"))
-            stubs = Path.GetDirectoryName(stubs)
-        Loop
-        Environment.SetEnvironmentVariable("PATH", Path.Combine(stubs, "stubs") & ":" & Environment.GetEnvironmentVariable("PATH"))
-        action()
-        Assert.True(Pump(Function() File.Exists(log) AndAlso File.ReadAllText(log).EndsWith(vbLf)))
-        Return File.ReadAllText(log).Trim()
     End Function
 
     ''' <summary>Opens tab 6 and waits until its check of activation and version has shown its result.</summary>
