@@ -278,13 +278,14 @@ Partial Public Class Form1
         Refresh()
 
         For y As Integer = 0 To ListOfDrivers.Items.Count - 1
+            kontrola = ""
             For i As Integer = 0 To 999
                 Try
                     Dim data As String = ini.ReadString("DriveInfo-" & ListOfDrivers.Items.Item(y), "Scann_" & i, "not")
                     If data <> "not" Then
                         ' Only runs of equal consecutive readings are collapsed. A reading that
-                        ' returns to an earlier value after a different one is kept. kontrola is
-                        ' not reset when moving to the next drive.
+                        ' returns to an earlier value after a different one is kept. Each drive
+                        ' starts its own run.
                         If data = kontrola Then
                             ' Deleting keys leaves gaps in the Scann_ numbering. This is why the
                             ' chart handlers count the existing keys instead of using the highest

@@ -338,6 +338,11 @@ Namespace ComponentFactory.Krypton.Toolkit
     Public Class KryptonTrackBar
         Inherits TrackBar
 
+        Public Sub New()
+            ' The small track bar keeps the height the designer gives it.
+            AutoSize = False
+        End Sub
+
         Public Property BackStyle As PaletteBackStyle
         Public Property DrawBackground As Boolean
         Public Property TrackBarSize As PaletteTrackBarSize
