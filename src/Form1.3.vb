@@ -343,12 +343,7 @@ Partial Public Class Form1
         ' This finds the first free Scann_ slot, from 0 to 999, and records the scan time there.
         ' citac keeps that index for the drive entries below. For example, if slots 0 to 4 are
         ' used, the time and every drive value go to Scann_5.
-        For citac = 0 To 999
-            If ini.ReadString("DriveDateScann", "Scann_" & citac, "not") = "not" Then
-                ini.Write("DriveDateScann", "Scann_" & citac, Now)
-                Exit For
-            End If
-        Next
+        citac = ZapsatKontrolu(ini, "DriveDateScann")
 
         Dim citac2 As Integer = 0
         Dim _drive As String
@@ -393,18 +388,18 @@ Partial Public Class Form1
     Private Sub Form1_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
         ZobrazitDetailníPřehled()
         ' Čísla kontrol složek a souborů se určí jednou za spuštění, jako u disků v GetAllDriveSize.
-        savekontrola = ZapsatKontrolu(iniFolder)
-        savekontrolaFile = ZapsatKontrolu(iniFile)
+        savekontrola = ZapsatKontrolu(iniFolder, "Scan")
+        savekontrolaFile = ZapsatKontrolu(iniFile, "Scan")
     End Sub
 
     ''' <summary>
-    ''' Zapíše čas kontroly do prvního volného klíče Scann_N sekce Scan a vrátí N.
+    ''' Zapíše čas kontroly do prvního volného klíče Scann_N sekce a vrátí N.
     ''' </summary>
-    Private Function ZapsatKontrolu(ByVal soubor As IniReader) As Integer
+    Private Function ZapsatKontrolu(ByVal soubor As IniReader, ByVal sekce As String) As Integer
         Dim citac As Integer
         For citac = 0 To 999
-            If soubor.ReadString("Scan", "Scann_" & citac, "not") = "not" Then
-                soubor.Write("Scan", "Scann_" & citac, Now)
+            If soubor.ReadString(sekce, "Scann_" & citac, "not") = "not" Then
+                soubor.Write(sekce, "Scann_" & citac, Now)
                 Exit For
             End If
         Next
