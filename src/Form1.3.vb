@@ -138,6 +138,7 @@ Partial Public Class Form1
             Catch ex As Exception
                 ' "0.01" marks a failed check and is tested for in RunWorkerCompleted.
                 netverze = "0.01"
+                FileClose(1)
             End Try
 
         Catch ex As Exception
@@ -243,9 +244,7 @@ Partial Public Class Form1
                     SlideAktual_img.Images.Add(My.Resources.Gen_ko_2)
                     btnAktualizovat.Text = "Novější verze uvolněna"
                 Else
-                    ' When netverze equals pcverze, neither branch runs and no result image is
-                    ' added.
-                    If netverze < pcverze Then
+                    If netverze <= pcverze Then
                         Aktualizovat = 0
                         SlideAktualizace.Images.Add(My.Resources.Gen_ok_2)
                         SlideAktual_img.Images.Add(My.Resources.Gen_ok_2)

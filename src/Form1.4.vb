@@ -87,7 +87,6 @@ Partial Public Class Form1
             Try
                 Dim data As String = ini.ReadString("DriveInfo-" & ListOfDrivers.Items.Item(ListOfDrivers.SelectedIndex), "Scann_" & i, "not")
                 If data <> "not" Then
-                    Chart1.Series(0).Points.Add(data)
                     ' The padding keeps the date column aligned for numbers up to 999. For
                     ' example, "7:   ", "42:  " and "123: " all have the same width.
                     If cislo < 10 Then
@@ -99,9 +98,10 @@ Partial Public Class Form1
                     End If
                     ' The date is looked up by the same index i in the shared DriveDateScann
                     ' section. The dates must therefore keep their index when readings are
-                    ' deleted. If the value cannot be converted to a Date, the rest of this entry
-                    ' is skipped, but its chart point has already been added.
+                    ' deleted. If the value cannot be converted to a Date, the whole entry is
+                    ' skipped, its chart point too.
                     Dim Datum As Date = ini.ReadString("DriveDateScann", "Scann_" & i, "nezjištěno")
+                    Chart1.Series(0).Points.Add(data)
                     VystupTextu = VystupTextu & Datum.ToString("yyyy.MM.dd HH:mm")
                     VystupTextu = VystupTextu & " " & data & "%"
                     KryptonRichTextBox1.Text += VystupTextu & vbCrLf
@@ -145,7 +145,6 @@ Partial Public Class Form1
             Try
                 Dim data As String = ini.ReadString("DriveInfo-" & lbDrive.Items.Item(lbDrive.SelectedIndex), "Scann_" & i, "not")
                 If data <> "not" Then
-                    Chart1.Series(0).Points.Add(data)
                     VýstupOdDo += 1
                     If cislo < 10 Then
                         VystupTextu = cislo & ":   "
@@ -155,6 +154,7 @@ Partial Public Class Form1
                         VystupTextu = cislo & ": "
                     End If
                     Dim Datum As Date = ini.ReadString("DriveDateScann", "Scann_" & i, "nezjištěno")
+                    Chart1.Series(0).Points.Add(data)
                     VystupTextu = VystupTextu & Datum.ToString("yyyy.MM.dd HH:mm")
                     VystupTextu = VystupTextu & " " & data & "%"
                     KryptonRichTextBox1.Text += VystupTextu & vbCrLf

@@ -7,6 +7,7 @@ Public Class WebTests
     <Theory>
     <InlineData("6.10", "Novější verze uvolněna", True)>
     <InlineData("5.00", "Program je aktuální", False)>
+    <InlineData("6.01", "Program je aktuální", False)>
     <InlineData(Nothing, "Kontrolu nelze dokončit", False)>
     Public Sub UpdateCheckComparesTheServersVersion(version As String, result As String, offered As Boolean)
         Using program As New RunningProgram(), server As WebServer = If(version Is Nothing, Nothing, New WebServer(version))
