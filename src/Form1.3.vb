@@ -257,7 +257,7 @@ Partial Public Class Form1
         FinKontrolaAktivace()
     End Sub
 
-    Private Sub Timer1_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles timAktualizace.Tick
+    Private Sub timAktualizace_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles timAktualizace.Tick
         Try
             timAktualizace.Enabled = False
             bgwAktualizace.RunWorkerAsync()
@@ -377,7 +377,7 @@ Partial Public Class Form1
         panStavProgramu.Visible = Nothing
     End Sub
 
-    Private Sub KryptonButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnVyřešit.Click
+    Private Sub btnVyřešit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnVyřešit.Click
         panStavProgramu.Visible = Nothing
         ' Selecting tab 6 raises SelectedPageChanged, which starts the activation and version
         ' check.
@@ -442,7 +442,7 @@ Partial Public Class Form1
         Process.Start(actPointPage)
     End Sub
 
-    Private Sub KryptonButton1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KryptonButton1.Click
+    Private Sub KryptonButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KryptonButton1.Click
         Process.Start("http://vyrobce.example/")
     End Sub
 

@@ -247,7 +247,7 @@ Partial Public Class Form1
         Next
     End Sub
 
-    Private Sub KryptonButton7_Click_1(sender As Object, e As EventArgs) Handles KryptonButton7.Click
+    Private Sub KryptonButton7_Click(sender As Object, e As EventArgs) Handles KryptonButton7.Click
         For i As Integer = 0 To Me.KryptonListBox1.Items.Count - 1 Step 1
             ' The list position becomes the key number, so no._0 is the highest priority.
             ini.Write("Priority", "no._" & i, Me.KryptonListBox1.Items(i))
