@@ -110,7 +110,7 @@ Partial Class Form1
         '
         'panA10.Panel
         '
-        Me.panA10.Panel.Controls.Add(Me.lnlPísmeno010)
+        Me.panA10.Panel.Controls.Add(Me.lblPísmeno10)
         Me.panA10.Panel.Controls.Add(Me.lblPomer10)
         Me.panA10.Panel.Controls.Add(Me.KryptonLabel76)
         Me.panA10.Panel.Controls.Add(Me.KryptonLabel77)
@@ -125,14 +125,14 @@ Partial Class Form1
         Me.panA10.TabIndex = 35
         Me.panA10.Visible = False
         '
-        'lnlPísmeno010
+        'lblPísmeno10
         '
-        Me.lnlPísmeno010.Location = New System.Drawing.Point(806, 3)
-        Me.lnlPísmeno010.Name = "lnlPísmeno010"
-        Me.lnlPísmeno010.Size = New System.Drawing.Size(18, 20)
-        Me.lnlPísmeno010.TabIndex = 34
-        Me.lnlPísmeno010.Values.Text = "A"
-        Me.lnlPísmeno010.Visible = False
+        Me.lblPísmeno10.Location = New System.Drawing.Point(806, 3)
+        Me.lblPísmeno10.Name = "lblPísmeno10"
+        Me.lblPísmeno10.Size = New System.Drawing.Size(18, 20)
+        Me.lblPísmeno10.TabIndex = 34
+        Me.lblPísmeno10.Values.Text = "A"
+        Me.lblPísmeno10.Visible = False
         '
         'lblPomer10
         '

@@ -393,7 +393,7 @@ Partial Public Class Form1
         Dim volné() As KryptonLabel = {lblVolné01, lblVolné02, lblVolné03, lblVolné04, lblVolné05, lblVolné06, lblVolné07, lblVolné08, lblVolné09, lblVolné10}
         Dim poměry() As ProgressBarControl = {lblPomer01, lblPomer02, lblPomer03, lblPomer04, lblPomer05, lblPomer06, lblPomer07, lblPomer08, lblPomer09, lblPomer10}
         Dim ikony() As DevExpress.XtraEditors.Controls.ImageSlider = {imgSlide01, imgSlide02, imgSlide03, imgSlide04, imgSlide05, imgSlide06, imgSlide07, imgSlide08, imgSlide09, imgSlide10}
-        Dim písmena() As KryptonLabel = {lnlPísmeno01, lnlPísmeno02, lnlPísmeno03, lnlPísmeno04, lnlPísmeno05, lnlPísmeno06, lnlPísmeno07, lnlPísmeno08, lnlPísmeno09, lnlPísmeno010}
+        Dim písmena() As KryptonLabel = {lblPísmeno01, lblPísmeno02, lblPísmeno03, lblPísmeno04, lblPísmeno05, lblPísmeno06, lblPísmeno07, lblPísmeno08, lblPísmeno09, lblPísmeno10}
 
         Dim priority As New List(Of String)
         For citac As Integer = 0 To 30
@@ -460,7 +460,7 @@ Partial Public Class Form1
             KryptonLabel70.Click, KryptonLabel71.Click, KryptonLabel76.Click, KryptonLabel77.Click, _
             KryptonLabel78.Click, KryptonLabel79.Click
         Dim ovládací As Control = sender
-        For Each písmeno As KryptonLabel In {lnlPísmeno01, lnlPísmeno02, lnlPísmeno03, lnlPísmeno04, lnlPísmeno05, lnlPísmeno06, lnlPísmeno07, lnlPísmeno08, lnlPísmeno09, lnlPísmeno010}
+        For Each písmeno As KryptonLabel In {lblPísmeno01, lblPísmeno02, lblPísmeno03, lblPísmeno04, lblPísmeno05, lblPísmeno06, lblPísmeno07, lblPísmeno08, lblPísmeno09, lblPísmeno10}
             If písmeno.Parent Is ovládací.Parent OrElse písmeno.Parent.Parent Is ovládací Then
                 lbDrive.SelectedItem = písmeno.Text
                 XtraTabControl1.SelectedTabPageIndex = 1

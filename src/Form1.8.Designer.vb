@@ -52,15 +52,15 @@ Partial Class Form1
     Friend WithEvents KryptonLabel59 As ComponentFactory.Krypton.Toolkit.KryptonLabel
     Friend WithEvents KryptonLabel64 As ComponentFactory.Krypton.Toolkit.KryptonLabel
     Friend WithEvents Chart1 As System.Windows.Forms.DataVisualization.Charting.Chart
-    Friend WithEvents lnlPísmeno01 As ComponentFactory.Krypton.Toolkit.KryptonLabel
-    Friend WithEvents lnlPísmeno02 As ComponentFactory.Krypton.Toolkit.KryptonLabel
-    Friend WithEvents lnlPísmeno03 As ComponentFactory.Krypton.Toolkit.KryptonLabel
-    Friend WithEvents lnlPísmeno04 As ComponentFactory.Krypton.Toolkit.KryptonLabel
-    Friend WithEvents lnlPísmeno05 As ComponentFactory.Krypton.Toolkit.KryptonLabel
-    Friend WithEvents lnlPísmeno06 As ComponentFactory.Krypton.Toolkit.KryptonLabel
-    Friend WithEvents lnlPísmeno07 As ComponentFactory.Krypton.Toolkit.KryptonLabel
-    Friend WithEvents lnlPísmeno08 As ComponentFactory.Krypton.Toolkit.KryptonLabel
-    Friend WithEvents lnlPísmeno09 As ComponentFactory.Krypton.Toolkit.KryptonLabel
-    Friend WithEvents lnlPísmeno010 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents lblPísmeno01 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents lblPísmeno02 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents lblPísmeno03 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents lblPísmeno04 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents lblPísmeno05 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents lblPísmeno06 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents lblPísmeno07 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents lblPísmeno08 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents lblPísmeno09 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents lblPísmeno10 As ComponentFactory.Krypton.Toolkit.KryptonLabel
     Friend WithEvents KryptonBorderEdge6 As ComponentFactory.Krypton.Toolkit.KryptonBorderEdge
 End Class

@@ -251,16 +251,16 @@ Partial Class Form1
         Me.KryptonLabel59 = New ComponentFactory.Krypton.Toolkit.KryptonLabel()
         Me.KryptonLabel64 = New ComponentFactory.Krypton.Toolkit.KryptonLabel()
         Me.Chart1 = New System.Windows.Forms.DataVisualization.Charting.Chart()
-        Me.lnlPísmeno01 = New ComponentFactory.Krypton.Toolkit.KryptonLabel()
-        Me.lnlPísmeno02 = New ComponentFactory.Krypton.Toolkit.KryptonLabel()
-        Me.lnlPísmeno03 = New ComponentFactory.Krypton.Toolkit.KryptonLabel()
-        Me.lnlPísmeno04 = New ComponentFactory.Krypton.Toolkit.KryptonLabel()
-        Me.lnlPísmeno05 = New ComponentFactory.Krypton.Toolkit.KryptonLabel()
-        Me.lnlPísmeno06 = New ComponentFactory.Krypton.Toolkit.KryptonLabel()
-        Me.lnlPísmeno07 = New ComponentFactory.Krypton.Toolkit.KryptonLabel()
-        Me.lnlPísmeno08 = New ComponentFactory.Krypton.Toolkit.KryptonLabel()
-        Me.lnlPísmeno09 = New ComponentFactory.Krypton.Toolkit.KryptonLabel()
-        Me.lnlPísmeno010 = New ComponentFactory.Krypton.Toolkit.KryptonLabel()
+        Me.lblPísmeno01 = New ComponentFactory.Krypton.Toolkit.KryptonLabel()
+        Me.lblPísmeno02 = New ComponentFactory.Krypton.Toolkit.KryptonLabel()
+        Me.lblPísmeno03 = New ComponentFactory.Krypton.Toolkit.KryptonLabel()
+        Me.lblPísmeno04 = New ComponentFactory.Krypton.Toolkit.KryptonLabel()
+        Me.lblPísmeno05 = New ComponentFactory.Krypton.Toolkit.KryptonLabel()
+        Me.lblPísmeno06 = New ComponentFactory.Krypton.Toolkit.KryptonLabel()
+        Me.lblPísmeno07 = New ComponentFactory.Krypton.Toolkit.KryptonLabel()
+        Me.lblPísmeno08 = New ComponentFactory.Krypton.Toolkit.KryptonLabel()
+        Me.lblPísmeno09 = New ComponentFactory.Krypton.Toolkit.KryptonLabel()
+        Me.lblPísmeno10 = New ComponentFactory.Krypton.Toolkit.KryptonLabel()
         Me.KryptonBorderEdge6 = New ComponentFactory.Krypton.Toolkit.KryptonBorderEdge()
         Me.KryptonBorderEdge5 = New ComponentFactory.Krypton.Toolkit.KryptonBorderEdge()
         Me.KryptonBorderEdge7 = New ComponentFactory.Krypton.Toolkit.KryptonBorderEdge()
@@ -402,7 +402,7 @@ Partial Class Form1
         '
         'panA01.Panel
         '
-        Me.panA01.Panel.Controls.Add(Me.lnlPísmeno01)
+        Me.panA01.Panel.Controls.Add(Me.lblPísmeno01)
         Me.panA01.Panel.Controls.Add(Me.lblPomer01)
         Me.panA01.Panel.Controls.Add(Me.KryptonLabel21)
         Me.panA01.Panel.Controls.Add(Me.KryptonLabel22)
@@ -417,14 +417,14 @@ Partial Class Form1
         Me.panA01.TabIndex = 26
         Me.panA01.Visible = False
         '
-        'lnlPísmeno01
+        'lblPísmeno01
         '
-        Me.lnlPísmeno01.Location = New System.Drawing.Point(806, 3)
-        Me.lnlPísmeno01.Name = "lnlPísmeno01"
-        Me.lnlPísmeno01.Size = New System.Drawing.Size(18, 20)
-        Me.lnlPísmeno01.TabIndex = 34
-        Me.lnlPísmeno01.Values.Text = "A"
-        Me.lnlPísmeno01.Visible = False
+        Me.lblPísmeno01.Location = New System.Drawing.Point(806, 3)
+        Me.lblPísmeno01.Name = "lblPísmeno01"
+        Me.lblPísmeno01.Size = New System.Drawing.Size(18, 20)
+        Me.lblPísmeno01.TabIndex = 34
+        Me.lblPísmeno01.Values.Text = "A"
+        Me.lblPísmeno01.Visible = False
         '
         'lblPomer01
         '
@@ -526,7 +526,7 @@ Partial Class Form1
         '
         'panA02.Panel
         '
-        Me.panA02.Panel.Controls.Add(Me.lnlPísmeno02)
+        Me.panA02.Panel.Controls.Add(Me.lblPísmeno02)
         Me.panA02.Panel.Controls.Add(Me.lblPomer02)
         Me.panA02.Panel.Controls.Add(Me.KryptonLabel24)
         Me.panA02.Panel.Controls.Add(Me.KryptonLabel26)
@@ -541,14 +541,14 @@ Partial Class Form1
         Me.panA02.TabIndex = 27
         Me.panA02.Visible = False
         '
-        'lnlPísmeno02
+        'lblPísmeno02
         '
-        Me.lnlPísmeno02.Location = New System.Drawing.Point(806, 3)
-        Me.lnlPísmeno02.Name = "lnlPísmeno02"
-        Me.lnlPísmeno02.Size = New System.Drawing.Size(18, 20)
-        Me.lnlPísmeno02.TabIndex = 34
-        Me.lnlPísmeno02.Values.Text = "A"
-        Me.lnlPísmeno02.Visible = False
+        Me.lblPísmeno02.Location = New System.Drawing.Point(806, 3)
+        Me.lblPísmeno02.Name = "lblPísmeno02"
+        Me.lblPísmeno02.Size = New System.Drawing.Size(18, 20)
+        Me.lblPísmeno02.TabIndex = 34
+        Me.lblPísmeno02.Values.Text = "A"
+        Me.lblPísmeno02.Visible = False
         '
         'lblPomer02
         '
@@ -916,7 +916,7 @@ Partial Class Form1
         '
         'panA03.Panel
         '
-        Me.panA03.Panel.Controls.Add(Me.lnlPísmeno03)
+        Me.panA03.Panel.Controls.Add(Me.lblPísmeno03)
         Me.panA03.Panel.Controls.Add(Me.lblPomer03)
         Me.panA03.Panel.Controls.Add(Me.KryptonLabel33)
         Me.panA03.Panel.Controls.Add(Me.KryptonLabel34)
@@ -931,14 +931,14 @@ Partial Class Form1
         Me.panA03.TabIndex = 28
         Me.panA03.Visible = False
         '
-        'lnlPísmeno03
+        'lblPísmeno03
         '
-        Me.lnlPísmeno03.Location = New System.Drawing.Point(806, 3)
-        Me.lnlPísmeno03.Name = "lnlPísmeno03"
-        Me.lnlPísmeno03.Size = New System.Drawing.Size(18, 20)
-        Me.lnlPísmeno03.TabIndex = 34
-        Me.lnlPísmeno03.Values.Text = "A"
-        Me.lnlPísmeno03.Visible = False
+        Me.lblPísmeno03.Location = New System.Drawing.Point(806, 3)
+        Me.lblPísmeno03.Name = "lblPísmeno03"
+        Me.lblPísmeno03.Size = New System.Drawing.Size(18, 20)
+        Me.lblPísmeno03.TabIndex = 34
+        Me.lblPísmeno03.Values.Text = "A"
+        Me.lblPísmeno03.Visible = False
         '
         'lblPomer03
         '
@@ -1040,7 +1040,7 @@ Partial Class Form1
         '
         'panA04.Panel
         '
-        Me.panA04.Panel.Controls.Add(Me.lnlPísmeno04)
+        Me.panA04.Panel.Controls.Add(Me.lblPísmeno04)
         Me.panA04.Panel.Controls.Add(Me.lblPomer04)
         Me.panA04.Panel.Controls.Add(Me.KryptonLabel44)
         Me.panA04.Panel.Controls.Add(Me.KryptonLabel45)
@@ -1055,14 +1055,14 @@ Partial Class Form1
         Me.panA04.TabIndex = 29
         Me.panA04.Visible = False
         '
-        'lnlPísmeno04
+        'lblPísmeno04
         '
-        Me.lnlPísmeno04.Location = New System.Drawing.Point(806, 3)
-        Me.lnlPísmeno04.Name = "lnlPísmeno04"
-        Me.lnlPísmeno04.Size = New System.Drawing.Size(18, 20)
-        Me.lnlPísmeno04.TabIndex = 34
-        Me.lnlPísmeno04.Values.Text = "A"
-        Me.lnlPísmeno04.Visible = False
+        Me.lblPísmeno04.Location = New System.Drawing.Point(806, 3)
+        Me.lblPísmeno04.Name = "lblPísmeno04"
+        Me.lblPísmeno04.Size = New System.Drawing.Size(18, 20)
+        Me.lblPísmeno04.TabIndex = 34
+        Me.lblPísmeno04.Values.Text = "A"
+        Me.lblPísmeno04.Visible = False
         '
         'lblPomer04
         '
@@ -1164,7 +1164,7 @@ Partial Class Form1
         '
         'panA05.Panel
         '
-        Me.panA05.Panel.Controls.Add(Me.lnlPísmeno05)
+        Me.panA05.Panel.Controls.Add(Me.lblPísmeno05)
         Me.panA05.Panel.Controls.Add(Me.lblPomer05)
         Me.panA05.Panel.Controls.Add(Me.KryptonLabel20)
         Me.panA05.Panel.Controls.Add(Me.KryptonLabel29)
@@ -1179,14 +1179,14 @@ Partial Class Form1
         Me.panA05.TabIndex = 30
         Me.panA05.Visible = False
         '
-        'lnlPísmeno05
+        'lblPísmeno05
         '
-        Me.lnlPísmeno05.Location = New System.Drawing.Point(806, 2)
-        Me.lnlPísmeno05.Name = "lnlPísmeno05"
-        Me.lnlPísmeno05.Size = New System.Drawing.Size(18, 20)
-        Me.lnlPísmeno05.TabIndex = 34
-        Me.lnlPísmeno05.Values.Text = "A"
-        Me.lnlPísmeno05.Visible = False
+        Me.lblPísmeno05.Location = New System.Drawing.Point(806, 2)
+        Me.lblPísmeno05.Name = "lblPísmeno05"
+        Me.lblPísmeno05.Size = New System.Drawing.Size(18, 20)
+        Me.lblPísmeno05.TabIndex = 34
+        Me.lblPísmeno05.Values.Text = "A"
+        Me.lblPísmeno05.Visible = False
         '
         'lblPomer05
         '
@@ -1288,7 +1288,7 @@ Partial Class Form1
         '
         'panA06.Panel
         '
-        Me.panA06.Panel.Controls.Add(Me.lnlPísmeno06)
+        Me.panA06.Panel.Controls.Add(Me.lblPísmeno06)
         Me.panA06.Panel.Controls.Add(Me.lblPomer06)
         Me.panA06.Panel.Controls.Add(Me.KryptonLabel40)
         Me.panA06.Panel.Controls.Add(Me.KryptonLabel41)
@@ -1303,14 +1303,14 @@ Partial Class Form1
         Me.panA06.TabIndex = 31
         Me.panA06.Visible = False
         '
-        'lnlPísmeno06
+        'lblPísmeno06
         '
-        Me.lnlPísmeno06.Location = New System.Drawing.Point(806, 3)
-        Me.lnlPísmeno06.Name = "lnlPísmeno06"
-        Me.lnlPísmeno06.Size = New System.Drawing.Size(18, 20)
-        Me.lnlPísmeno06.TabIndex = 34
-        Me.lnlPísmeno06.Values.Text = "A"
-        Me.lnlPísmeno06.Visible = False
+        Me.lblPísmeno06.Location = New System.Drawing.Point(806, 3)
+        Me.lblPísmeno06.Name = "lblPísmeno06"
+        Me.lblPísmeno06.Size = New System.Drawing.Size(18, 20)
+        Me.lblPísmeno06.TabIndex = 34
+        Me.lblPísmeno06.Values.Text = "A"
+        Me.lblPísmeno06.Visible = False
         '
         'lblPomer06
         '
@@ -1412,7 +1412,7 @@ Partial Class Form1
         '
         'panA07.Panel
         '
-        Me.panA07.Panel.Controls.Add(Me.lnlPísmeno07)
+        Me.panA07.Panel.Controls.Add(Me.lblPísmeno07)
         Me.panA07.Panel.Controls.Add(Me.lblPomer07)
         Me.panA07.Panel.Controls.Add(Me.KryptonLabel52)
         Me.panA07.Panel.Controls.Add(Me.KryptonLabel53)
@@ -1427,14 +1427,14 @@ Partial Class Form1
         Me.panA07.TabIndex = 32
         Me.panA07.Visible = False
         '
-        'lnlPísmeno07
+        'lblPísmeno07
         '
-        Me.lnlPísmeno07.Location = New System.Drawing.Point(806, 3)
-        Me.lnlPísmeno07.Name = "lnlPísmeno07"
-        Me.lnlPísmeno07.Size = New System.Drawing.Size(18, 20)
-        Me.lnlPísmeno07.TabIndex = 34
-        Me.lnlPísmeno07.Values.Text = "A"
-        Me.lnlPísmeno07.Visible = False
+        Me.lblPísmeno07.Location = New System.Drawing.Point(806, 3)
+        Me.lblPísmeno07.Name = "lblPísmeno07"
+        Me.lblPísmeno07.Size = New System.Drawing.Size(18, 20)
+        Me.lblPísmeno07.TabIndex = 34
+        Me.lblPísmeno07.Values.Text = "A"
+        Me.lblPísmeno07.Visible = False
         '
         'lblPomer07
         '
@@ -1536,7 +1536,7 @@ Partial Class Form1
         '
         'panA08.Panel
         '
-        Me.panA08.Panel.Controls.Add(Me.lnlPísmeno08)
+        Me.panA08.Panel.Controls.Add(Me.lblPísmeno08)
         Me.panA08.Panel.Controls.Add(Me.lblPomer08)
         Me.panA08.Panel.Controls.Add(Me.KryptonLabel60)
         Me.panA08.Panel.Controls.Add(Me.KryptonLabel61)
@@ -1551,14 +1551,14 @@ Partial Class Form1
         Me.panA08.TabIndex = 33
         Me.panA08.Visible = False
         '
-        'lnlPísmeno08
+        'lblPísmeno08
         '
-        Me.lnlPísmeno08.Location = New System.Drawing.Point(806, 2)
-        Me.lnlPísmeno08.Name = "lnlPísmeno08"
-        Me.lnlPísmeno08.Size = New System.Drawing.Size(18, 20)
-        Me.lnlPísmeno08.TabIndex = 34
-        Me.lnlPísmeno08.Values.Text = "A"
-        Me.lnlPísmeno08.Visible = False
+        Me.lblPísmeno08.Location = New System.Drawing.Point(806, 2)
+        Me.lblPísmeno08.Name = "lblPísmeno08"
+        Me.lblPísmeno08.Size = New System.Drawing.Size(18, 20)
+        Me.lblPísmeno08.TabIndex = 34
+        Me.lblPísmeno08.Values.Text = "A"
+        Me.lblPísmeno08.Visible = False
         '
         'lblPomer08
         '
@@ -1660,7 +1660,7 @@ Partial Class Form1
         '
         'panA09.Panel
         '
-        Me.panA09.Panel.Controls.Add(Me.lnlPísmeno09)
+        Me.panA09.Panel.Controls.Add(Me.lblPísmeno09)
         Me.panA09.Panel.Controls.Add(Me.lblPomer09)
         Me.panA09.Panel.Controls.Add(Me.KryptonLabel68)
         Me.panA09.Panel.Controls.Add(Me.KryptonLabel69)
@@ -1675,14 +1675,14 @@ Partial Class Form1
         Me.panA09.TabIndex = 34
         Me.panA09.Visible = False
         '
-        'lnlPísmeno09
+        'lblPísmeno09
         '
-        Me.lnlPísmeno09.Location = New System.Drawing.Point(806, 5)
-        Me.lnlPísmeno09.Name = "lnlPísmeno09"
-        Me.lnlPísmeno09.Size = New System.Drawing.Size(18, 20)
-        Me.lnlPísmeno09.TabIndex = 34
-        Me.lnlPísmeno09.Values.Text = "A"
-        Me.lnlPísmeno09.Visible = False
+        Me.lblPísmeno09.Location = New System.Drawing.Point(806, 5)
+        Me.lblPísmeno09.Name = "lblPísmeno09"
+        Me.lblPísmeno09.Size = New System.Drawing.Size(18, 20)
+        Me.lblPísmeno09.TabIndex = 34
+        Me.lblPísmeno09.Values.Text = "A"
+        Me.lblPísmeno09.Visible = False
         '
         'lblPomer09
         '

@@ -7,7 +7,7 @@ Public Class OverviewTests
 no._0=/")
             Dim form = program.Form
             Assert.True(form.panA01.Visible)
-            Assert.Equal("/", form.lnlPísmeno01.Text)
+            Assert.Equal("/", form.lblPísmeno01.Text)
             Dim used As Integer = form.lblPomer01.EditValue
             Assert.InRange(used, 0, 100)
             Assert.EndsWith(" GB", form.lblCelkem01.Text)
