@@ -278,7 +278,7 @@ Partial Class Form1
         Me.KryptonGroup7.Panel.Controls.Add(Me.KryptonLabel56)
         Me.KryptonGroup7.Panel.Controls.Add(Me.KryptonRichTextBox1)
         Me.KryptonGroup7.Panel.Controls.Add(Me.KryptonBorderEdge2)
-        Me.KryptonGroup7.Panel.Controls.Add(Me.ListOfDrivers)
+        Me.KryptonGroup7.Panel.Controls.Add(Me.ListOfDrives)
         Me.KryptonGroup7.Panel.Controls.Add(Me.lbDatumScannu)
         Me.KryptonGroup7.Panel.Controls.Add(Me.KryptonLabel38)
         Me.KryptonGroup7.Panel.Controls.Add(Me.KryptonLabel48)
@@ -340,16 +340,16 @@ Partial Class Form1
         Me.KryptonBorderEdge2.Size = New System.Drawing.Size(1, 362)
         Me.KryptonBorderEdge2.Text = "KryptonBorderEdge2"
         '
-        'ListOfDrivers
+        'ListOfDrives
         '
-        Me.ListOfDrivers.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
-        Me.ListOfDrivers.DropDownWidth = 121
-        Me.ListOfDrivers.Items.AddRange(New Object() {"A", "B", "C", "D", "E", "F", "G", "H", "I", "J", "K", "L", "M", "N", "O", "P", "Q", "R", "S", "T", "U", "V", "W", "X", "Y", "Z"})
-        Me.ListOfDrivers.Location = New System.Drawing.Point(779, 67)
-        Me.ListOfDrivers.Name = "ListOfDrivers"
-        Me.ListOfDrivers.Size = New System.Drawing.Size(66, 21)
-        Me.ListOfDrivers.TabIndex = 2
-        Me.ListOfDrivers.TabStop = False
+        Me.ListOfDrives.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.ListOfDrives.DropDownWidth = 121
+        Me.ListOfDrives.Items.AddRange(New Object() {"A", "B", "C", "D", "E", "F", "G", "H", "I", "J", "K", "L", "M", "N", "O", "P", "Q", "R", "S", "T", "U", "V", "W", "X", "Y", "Z"})
+        Me.ListOfDrives.Location = New System.Drawing.Point(779, 67)
+        Me.ListOfDrives.Name = "ListOfDrives"
+        Me.ListOfDrives.Size = New System.Drawing.Size(66, 21)
+        Me.ListOfDrives.TabIndex = 2
+        Me.ListOfDrives.TabStop = False
         '
         'lbDatumScannu
         '

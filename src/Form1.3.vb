@@ -348,10 +348,10 @@ Partial Public Class Form1
         Dim _drive As String
         ' The loop runs to Count inclusive. The pass past the last item fails in the Catch and
         ' ends the method.
-        For citac2 = 0 To ListOfDrivers.Items.Count
+        For citac2 = 0 To ListOfDrives.Items.Count
 
             Try
-                _drive = ListOfDrivers.Items.Item(citac2)
+                _drive = ListOfDrives.Items.Item(citac2)
             Catch ex As Exception
                 Exit Sub
             End Try

@@ -53,7 +53,7 @@ Partial Public Class Form1
         End Try
     End Function
 
-    Private Sub ListOfDrivers_SelectedValueChanged(sender As Object, e As EventArgs) Handles ListOfDrivers.SelectedValueChanged
+    Private Sub ListOfDrives_SelectedValueChanged(sender As Object, e As EventArgs) Handles ListOfDrives.SelectedValueChanged
         ' When not activated, the status is shown instead of the history.
         ' lbDrive_SelectedValueChanged has no such check.
         If aktivováno = 0 Then
@@ -65,14 +65,14 @@ Partial Public Class Form1
         lbDatumScannu.Items.Clear()
         Dim cislo As Integer = 1
         KryptonRichTextBox1.Text = "" : Dim VystupTextu As String
-        hdHistorieDisku.Text = "Graf historie využití disku " & ListOfDrivers.Items.Item(ListOfDrivers.SelectedIndex)
+        hdHistorieDisku.Text = "Graf historie využití disku " & ListOfDrives.Items.Item(ListOfDrives.SelectedIndex)
 
         Dim pocetSkenovaní As Integer = 0
         ' This first pass only counts the stored readings, so the X axis can be sized before any
         ' point is drawn. Indexes above 999 are never read.
         For i As Integer = 0 To 999
             Try
-                Dim ntext As String = ini.ReadString("DriveInfo-" & ListOfDrivers.Items.Item(ListOfDrivers.SelectedIndex), "Scann_" & i, "not")
+                Dim ntext As String = ini.ReadString("DriveInfo-" & ListOfDrives.Items.Item(ListOfDrives.SelectedIndex), "Scann_" & i, "not")
                 If ntext <> "not" Then
                     pocetSkenovaní += 1
                 End If
@@ -85,7 +85,7 @@ Partial Public Class Form1
 
         For i As Integer = 0 To 999
             Try
-                Dim data As String = ini.ReadString("DriveInfo-" & ListOfDrivers.Items.Item(ListOfDrivers.SelectedIndex), "Scann_" & i, "not")
+                Dim data As String = ini.ReadString("DriveInfo-" & ListOfDrives.Items.Item(ListOfDrives.SelectedIndex), "Scann_" & i, "not")
                 If data <> "not" Then
                     ' The padding keeps the date column aligned for numbers up to 999. For
                     ' example, "7:   ", "42:  " and "123: " all have the same width.
@@ -274,14 +274,14 @@ Partial Public Class Form1
 
         Cursor = Cursors.WaitCursor
         ' Progress advances once per drive, not once per reading.
-        panProcento.Properties.Maximum = ListOfDrivers.Items.Count
+        panProcento.Properties.Maximum = ListOfDrives.Items.Count
         Refresh()
 
-        For y As Integer = 0 To ListOfDrivers.Items.Count - 1
+        For y As Integer = 0 To ListOfDrives.Items.Count - 1
             kontrola = ""
             For i As Integer = 0 To 999
                 Try
-                    Dim data As String = ini.ReadString("DriveInfo-" & ListOfDrivers.Items.Item(y), "Scann_" & i, "not")
+                    Dim data As String = ini.ReadString("DriveInfo-" & ListOfDrives.Items.Item(y), "Scann_" & i, "not")
                     If data <> "not" Then
                         ' Only runs of equal consecutive readings are collapsed. A reading that
                         ' returns to an earlier value after a different one is kept. Each drive
@@ -290,7 +290,7 @@ Partial Public Class Form1
                             ' Deleting keys leaves gaps in the Scann_ numbering. This is why the
                             ' chart handlers count the existing keys instead of using the highest
                             ' index.
-                            ini.DeleteKey("DriveInfo-" & ListOfDrivers.Items.Item(y), "Scann_" & i)
+                            ini.DeleteKey("DriveInfo-" & ListOfDrives.Items.Item(y), "Scann_" & i)
                         Else
                             kontrola = data
                         End If
@@ -312,8 +312,8 @@ Partial Public Class Form1
         Refresh()
         ' This needs at least two drives in the list. The handler is also called directly, because
         ' setting the same index again raises no change event.
-        ListOfDrivers.SelectedIndex = 1
-        ListOfDrivers_SelectedValueChanged(Nothing, Nothing)
+        ListOfDrives.SelectedIndex = 1
+        ListOfDrives_SelectedValueChanged(Nothing, Nothing)
         KryptonMessageBox.Show("Pročištěno", Text, MessageBoxButtons.OK, MessageBoxIcon.Information)
         panProcento.Visible = False
     End Sub

@@ -1,7 +1,7 @@
 Partial Class Form1
     Inherits ComponentFactory.Krypton.Toolkit.KryptonForm
 
-    Friend WithEvents ListOfDrivers As ComponentFactory.Krypton.Toolkit.KryptonComboBox
+    Friend WithEvents ListOfDrives As ComponentFactory.Krypton.Toolkit.KryptonComboBox
     Friend WithEvents lbDrive As ComponentFactory.Krypton.Toolkit.KryptonComboBox
     Friend WithEvents KryptonGroup18 As ComponentFactory.Krypton.Toolkit.KryptonGroup
     Friend WithEvents KryptonButton4 As ComponentFactory.Krypton.Toolkit.KryptonButton

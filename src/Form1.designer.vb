@@ -200,7 +200,7 @@ Partial Class Form1
         Me.lblCelkem10 = New ComponentFactory.Krypton.Toolkit.KryptonLabel()
         Me.lblVolné10 = New ComponentFactory.Krypton.Toolkit.KryptonLabel()
         Me.lblObsazeno10 = New ComponentFactory.Krypton.Toolkit.KryptonLabel()
-        Me.ListOfDrivers = New ComponentFactory.Krypton.Toolkit.KryptonComboBox()
+        Me.ListOfDrives = New ComponentFactory.Krypton.Toolkit.KryptonComboBox()
         Me.lbDrive = New ComponentFactory.Krypton.Toolkit.KryptonComboBox()
         Me.KryptonGroup18 = New ComponentFactory.Krypton.Toolkit.KryptonGroup()
         Me.KryptonButton4 = New ComponentFactory.Krypton.Toolkit.KryptonButton()

@@ -37,7 +37,7 @@ Scann_1=10")
             Assert.Equal(0, form.aktivováno)
 
             form.XtraTabControl1.SelectedTabPageIndex = 1
-            form.ListOfDrivers.SelectedIndex = 0
+            form.ListOfDrives.SelectedIndex = 0
             Assert.True(form.panStavProgramu.Visible)
             Assert.Equal(0, form.Chart1.Series(0).Points.Count)
 
