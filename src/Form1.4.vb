@@ -140,12 +140,10 @@ Partial Public Class Form1
         Chart1.ChartAreas(0).AxisX.Maximum = pocetSkenovaní
         Chart1.ChartAreas(0).AxisY.Maximum = 100
 
-        Dim VýstupOdDo As Integer = 1
         For i As Integer = 0 To 999
             Try
                 Dim data As String = ini.ReadString("DriveInfo-" & lbDrive.Items.Item(lbDrive.SelectedIndex), "Scann_" & i, "not")
                 If data <> "not" Then
-                    VýstupOdDo += 1
                     If cislo < 10 Then
                         VystupTextu = cislo & ":   "
                     ElseIf cislo < 100 Then
@@ -270,7 +268,6 @@ Partial Public Class Form1
 
         panProcento.Visible = True
         Dim kontrola As String = ""
-        Dim pocet As Integer = 0
 
         Cursor = Cursors.WaitCursor
         ' Progress advances once per drive, not once per reading.
