@@ -12,7 +12,7 @@ Partial Public Class Form1
 
     Private Sub XtraTabControl1_SelectedPageChanged(ByVal sender As System.Object, ByVal e As DevExpress.XtraTab.TabPageChangedEventArgs) Handles XtraTabControl1.SelectedPageChanged
         'moduly asynchroního načítání jsou vypnuty při změně záložky a kursor útočí na zobrazovaný modul
-        timOProgramu.Enabled = Nothing
+        timOProgramu.Enabled = False
         MyBase.Cursor = Cursors.Default
 
         'Pokud navolena záložka spravovat programy, vyplní se aktualizační modul informacemi o aktivaci a aktualizaci spolu s čerstvými informacemi z internetu a kontroluje se stavový obraz programu
@@ -20,15 +20,14 @@ Partial Public Class Form1
             '#Aktualizační modul'
 
             lblAktualizovat.Text = "Probíhá hledání nové verze"
-            ' Assigning Nothing to a Boolean property sets it to False.
-            btnAktualizovat.Visible = Nothing
+            btnAktualizovat.Visible = False
             btnAktOnline.Visible = True
-            btnAktOnline.Enabled = Nothing
-            KryptonButton6.Enabled = Nothing
-            btnUložitKlíč.Enabled = Nothing
-            tbActOverMail.Enabled = Nothing
-            tbActOverKlic.Enabled = Nothing
-            panStavProgramu.Visible = Nothing
+            btnAktOnline.Enabled = False
+            KryptonButton6.Enabled = False
+            btnUložitKlíč.Enabled = False
+            tbActOverMail.Enabled = False
+            tbActOverKlic.Enabled = False
+            panStavProgramu.Visible = False
 
             ' btnUložitKlíč was disabled just above, so this block always runs.
             If btnUložitKlíč.Enabled = False Then
@@ -294,10 +293,10 @@ Partial Public Class Form1
                 btnAktualizovat.Text = "Aktualizovat"
             Else
                 If btnAktualizovat.Text = "Program je aktuální" Then
-                    btnAktualizovat.Visible = Nothing
+                    btnAktualizovat.Visible = False
                     lblAktualizovat.Text = "Program je aktuální"
                 Else
-                    btnAktualizovat.Visible = Nothing
+                    btnAktualizovat.Visible = False
                     lblAktualizovat.Text = "Kontrolu nelze dokončit"
                 End If
             End If
@@ -374,11 +373,11 @@ Partial Public Class Form1
     End Sub
 
     Private Sub ButtonSpecAny1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonSpecAny1.Click, KryptonButton2.Click
-        panStavProgramu.Visible = Nothing
+        panStavProgramu.Visible = False
     End Sub
 
     Private Sub btnVyřešit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnVyřešit.Click
-        panStavProgramu.Visible = Nothing
+        panStavProgramu.Visible = False
         ' Selecting tab 6 raises SelectedPageChanged, which starts the activation and version
         ' check.
         XtraTabControl1.SelectedTabPageIndex = 6
