@@ -18,7 +18,7 @@ Partial Public Class Form1
         Try
             ' Only an uppercase first letter picks a lettered icon. Anything else, or a missing
             ' drive, falls back to Drive__.
-            Dim pismeno As String = drive.Name.ToString.Substring(0, 1)
+            Dim pismeno As String = drive.Name.Substring(0, 1)
             Select Case pismeno
                 Case "A" : Return My.Resources.Drive_A
                 Case "B" : Return My.Resources.Drive_B
@@ -360,7 +360,7 @@ Partial Public Class Form1
                     Dim velikost As String = (Int((GetFolderSize(lbMonitorovanéSložky.Items.Item(i), True) / 1024) / 10.24) / 100)
                     ' The size is stored under the key savekontrola in the folder's own section. A
                     ' failed write is silently ignored, and the loop goes on.
-                    Try : iniFolder.Write(lbMonitorovanéSložky.Items.Item(i), savekontrola, velikost.ToString)  'uložení
+                    Try : iniFolder.Write(lbMonitorovanéSložky.Items.Item(i), savekontrola, velikost)  'uložení
                     Catch ex As Exception
                     End Try
                 Catch exp As Exception
